@@ -1,0 +1,54 @@
+Partial Class SettingWin
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDownA31 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBoxA20 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelA22 As System.Windows.Forms.Label
+    Friend WithEvents LabelA21 As System.Windows.Forms.Label
+    Friend WithEvents LabelA20 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownA21 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBoxA10 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelA12 As System.Windows.Forms.Label
+    Friend WithEvents LabelA11 As System.Windows.Forms.Label
+    Friend WithEvents LabelA10 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownA11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelA02 As System.Windows.Forms.Label
+    Friend WithEvents LabelA01 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxA99 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBoxA99 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBoxA91 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxA90 As System.Windows.Forms.GroupBox
+    Friend WithEvents ListBoxA93 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxA92 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxA91 As System.Windows.Forms.ListBox
+    Friend WithEvents GroupBoxA70 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelA72 As System.Windows.Forms.Label
+    Friend WithEvents LabelA71 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownA71 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBoxA60 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelA62 As System.Windows.Forms.Label
+    Friend WithEvents LabelA61 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownA61 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBoxA50 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelA52 As System.Windows.Forms.Label
+    Friend WithEvents LabelA51 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownA51 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBoxA40 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelA42 As System.Windows.Forms.Label
+    Friend WithEvents LabelA41 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownA41 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+End Class
