@@ -158,7 +158,9 @@ Public Class EnemyEdit
 
         Try
             ' Clearing first keeps rows from an earlier type out of the new load. The names are
-            ' read before the per-type settings.
+            ' read before the per-type settings. The grid's new-row line is off while the bound
+            ' table fills: Mono's grid drops the last added row otherwise.
+            dg2.AllowUserToAddRows = False
             opt.Clear()
             opt.LoadMobname(sFpass & "lib\mobname.lua", 0)
             ' Same index to file number mapping as BSave_Click: index 3 loads vs_enemy_4.ini, and
@@ -176,6 +178,8 @@ Public Class EnemyEdit
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
+        Finally
+            dg2.AllowUserToAddRows = True
         End Try
 
         BSave.Enabled = True
@@ -459,7 +463,6 @@ Public Class EnemyEdit
 
         End Select
         RichTextBox1.SelectionFont = boldFont
-        boldFont.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

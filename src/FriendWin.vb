@@ -55,6 +55,8 @@ Public Class FriendWin
     Private Sub LoadFriend()
         Cover.Visible = True
         Try
+            ' Mono's grid drops the last row added to the bound table while the new-row line is on.
+            dg1.AllowUserToAddRows = False
             cFld.Clear()
             If cFld.LoadIni(sFpass & "friend.ini") = True Then
                 Cover.Visible = False
@@ -62,6 +64,8 @@ Public Class FriendWin
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
+        Finally
+            dg1.AllowUserToAddRows = True
         End Try
 
         BSave.Enabled = True
@@ -139,7 +143,6 @@ Public Class FriendWin
         End Select
 
         RichTextBox1.SelectionFont = f2
-        f2.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click

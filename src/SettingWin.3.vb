@@ -287,6 +287,7 @@ Partial Public Class SettingWin
 
         ' 攻撃関連
         NumericUpDown301.Value = Decimal.Parse(opt.GetString("ATTACK_SKILL_LEVEL"))
+        NumericUpDown302.Value = Decimal.Parse(opt.GetString("ATTACK_SKILL_LEVEL1"))
         NumericUpDown305.Value = Decimal.Parse(opt.GetString("ATTACK_SKILL_LEVEL2"))
         ' Value 1 checks the first box and value 2 checks the second. Any other value leaves both
         ' unchecked.

@@ -173,7 +173,7 @@ Partial Public Class SettingWin
         opt.SetRow("ATTACK_AUTOSKILL_RATE_E", NumericUpDown902.Value.ToString, "")
         opt.SetRow("ATTACK_AUTOSKILL_RATE_T", NumericUpDown903.Value.ToString, "")
         opt.SetRow("LIMIT_MIN_SP_ATTACKSKILL", NumericUpDown910.Value.ToString, "")
-        opt.SetRow("LIMITSP_USE_BOOST", NumericUpDown910.Value.ToString, "")
+        opt.SetRow("LIMITSP_USE_BOOST", NumericUpDown911.Value.ToString, "")
         tmp = 0
         If CheckBox903.Checked = True Then tmp = 1
         opt.SetRow("ATTACK_AUTOSKILL_RATE_SP", tmp.ToString, "")

@@ -77,28 +77,27 @@ Partial Public Class SettingWin
     Dim currenthom As Integer
     Dim currentSPR As Integer
     ''' <summary>
-    ''' This and the other String(,) tables below are Nothing until assigned. Indexing them, or
-    ''' calling UBound on them, before then fails at run time. Each is indexed (row, column), and VB
-    ''' bounds are inclusive: a table created as (4, 1) has 5 rows and 2 columns, and UBound(t, 1)
-    ''' returns 4.
+    ''' This and the other String(,) tables below are sized here for the entries SettingWin_Load
+    ''' fills. Each is indexed (column, entry): column 0 holds the code and column 1 the name, and
+    ''' VB bounds are inclusive, so sk_atk(1, 15) holds 16 entries.
     ''' </summary>
-    Dim sk_atk As String(,)
+    Dim sk_atk(1, 15) As String
     ''' <summary>
     ''' This is a one-dimensional array, so it takes a single index, unlike the String(,) tables
     ''' around it.
     ''' </summary>
     Dim sk_atk_txt() As String
-    Dim sk_bst As String(,)
-    Dim sk_rst As String(,)
-    Dim sk_brk As String(,)
-    Dim sk_ara As String(,)
-    Dim sk_rep As String(,)
-    Dim sk_menu As String(,)
+    Dim sk_bst(1, 13) As String
+    Dim sk_rst(1, 3) As String
+    Dim sk_brk(1, 6) As String
+    Dim sk_ara(1, 5) As String
+    Dim sk_rep(1, 18) As String
+    Dim sk_menu(1, 7) As String
     ''' <summary>
-    ''' These three arrays are Nothing until assigned. Their lengths are set separately, and nothing
-    ''' in these declarations makes them match.
+    ''' One entry for each of the ten backup slots; backup_files holds the 43 files of the backup
+    ''' table (indexes 0-42).
     ''' </summary>
-    Dim backup_type() As Integer
-    Dim backup_txt() As String
-    Dim backup_files() As String
+    Dim backup_type(9) As Integer
+    Dim backup_txt(9) As String
+    Dim backup_files(42) As String
 End Class

@@ -675,3 +675,149 @@ Public Class cFriend
 
 
 End Class
+
+''' <summary>
+''' Settings table of "KEY = VALUE" lines keyed by ID. Comment lines ("#" and empty lines) are
+''' kept with the key that follows them and written back above it.
+''' </summary>
+Public Class cOpt
+    Inherits DataTable
+
+    Public Sub New()
+        Dim datacol As DataColumn
+
+        datacol = New DataColumn()
+        With datacol
+            .ColumnName = "ID" : .ReadOnly = True : .Unique = True
+        End With
+        Me.Columns.Add(datacol)
+        Me.PrimaryKey = New DataColumn() {Me.Columns("ID")}
+
+        datacol = New DataColumn()
+        With datacol
+            .ColumnName = "Value" : .ReadOnly = False : .Unique = False
+        End With
+        Me.Columns.Add(datacol)
+
+        datacol = New DataColumn()
+        With datacol
+            .ColumnName = "Comment" : .ReadOnly = False : .Unique = False
+        End With
+        Me.Columns.Add(datacol)
+
+    End Sub
+
+    ''' <summary>
+    ''' Adds the key or overwrites its value. An empty comment keeps the comment already stored.
+    ''' </summary>
+    Public Sub SetRow(ByVal a_id As String, ByVal a_value As String, ByVal a_comment As String)
+        Dim row As DataRow
+
+        row = Me.Rows.Find(a_id)
+        If row Is Nothing Then
+            row = Me.NewRow
+            row("ID") = a_id
+            row("Value") = a_value
+            row("Comment") = a_comment
+            Me.Rows.Add(row)
+        Else
+            row("Value") = a_value
+            If a_comment <> "" Then row("Comment") = a_comment
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Sets only a key that is not there yet, so values already loaded are kept.
+    ''' </summary>
+    Public Sub SetNewRow(ByVal a_id As String, ByVal a_value As String, ByVal a_comment As String)
+        If Me.Rows.Find(a_id) Is Nothing Then SetRow(a_id, a_value, a_comment)
+    End Sub
+
+    Public Sub DelRow(ByVal key As String)
+        Dim wrow As DataRow
+
+        wrow = Me.Rows.Find(key)
+        If Not wrow Is Nothing Then
+            wrow.Delete()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Returns False when the file is missing. Values of keys already held are overwritten, so a
+    ''' file loaded later wins over one loaded earlier.
+    ''' </summary>
+    Public Function LoadOpt(ByVal fname As String) As Boolean
+        Dim sr As System.IO.StreamReader
+        Dim realline As String
+        Dim iLoc As Integer
+        Dim wcomment As String
+
+        If Not System.IO.File.Exists(fname) Then Return False
+
+        sr = New System.IO.StreamReader(fname, System.Text.Encoding.GetEncoding("shift_jis"))
+        wcomment = ""
+        While sr.Peek() <> -1
+            realline = sr.ReadLine()
+            iLoc = realline.IndexOf("=")
+            If realline = "" OrElse realline.Substring(0, 1) = "#" Then
+                wcomment = wcomment & realline & vbCrLf
+            ElseIf iLoc <> -1 Then
+                SetRow(realline.Substring(0, iLoc).Trim, realline.Substring(iLoc + 1).Trim, wcomment)
+                wcomment = ""
+            End If
+        End While
+        sr.Close()
+
+        Return True
+    End Function
+
+    Public Function SaveOpt(ByVal fname As String) As Boolean
+        Dim retstr As String
+        Dim wrow As DataRow
+
+        retstr = ""
+        For Each wrow In Me.Rows
+            retstr = retstr & wrow("Comment").ToString() & wrow("ID").ToString() & " = " & wrow("Value").ToString() & vbCrLf
+        Next
+        With New System.IO.StreamWriter(fname, False, System.Text.Encoding.GetEncoding(932))
+            .Write(retstr)
+            .Close()
+        End With
+
+        Return True
+    End Function
+
+    Public Function SaveNewOpt(ByVal fname As String) As Boolean
+        Return SaveOpt(fname)
+    End Function
+
+    ''' <summary>
+    ''' Returns "" for a missing key.
+    ''' </summary>
+    Public Function GetString(ByVal key As String) As String
+        Dim wrow As DataRow
+
+        wrow = Me.Rows.Find(key)
+        If wrow Is Nothing Then Return ""
+        Return wrow("Value").ToString()
+    End Function
+
+    ''' <summary>
+    ''' Returns 0 for a missing key. Val also reads a position such as "617.5".
+    ''' </summary>
+    Public Function GetInt(ByVal key As String) As Integer
+        Return CInt(Val(GetString(key)))
+    End Function
+
+    Public Function GetInt64(ByVal key As String) As Long
+        If GetString(key) = "" Then Return 0
+        Return Long.Parse(GetString(key))
+    End Function
+
+    ''' <summary>
+    ''' The files hold 0 or 1; any value other than 0 reads as True.
+    ''' </summary>
+    Public Function GetBoolean(ByVal key As String) As Boolean
+        Return GetInt(key) <> 0
+    End Function
+End Class

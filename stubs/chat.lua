@@ -1,0 +1,2 @@
+-- Stand-in for the companion AI's own chat.lua (the AI is not part of this project).
+-- AlviVel only checks that this file exists to know it was started in an AI folder.
