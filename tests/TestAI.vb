@@ -41,14 +41,24 @@ Module TestAI
         End While
     End Sub
 
+    ''' <summary>Raises a control's event as the user's input would (OnClick, OnDragDrop, OnKeyDown).</summary>
+    Sub Raise(c As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance,
+                                   Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    Sub Drop(c As Control, text As String)
+        Raise(c, "OnDragDrop", New DragEventArgs(New DataObject(text), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+    End Sub
+
     Function Ini(name As String) As cOpt
         Dim o As New cOpt
         o.LoadOpt(Path.Combine(AI, name))
         Return o
     End Function
 
-    Sub WriteText(name As String, text As String)
-        File.WriteAllText(Path.Combine(AI, name), text.Replace(vbLf, vbCrLf), SJIS)
+    Sub WriteText(name As String, ParamArray lines As String())
+        File.WriteAllText(Path.Combine(AI, name), String.Join(vbCrLf, lines) & vbCrLf, SJIS)
     End Sub
 
     Function ReadText(name As String) As String
@@ -84,7 +94,7 @@ Module TestAI
                                           Catch ex As Exception
                                               failure = ex
                                           End Try
-                                          If dialog.Visible Then dialog.Close()
+                                          If dialog.Visible AndAlso dialog.DialogResult = DialogResult.None Then dialog.Close()
                                       End Sub)
                     End If
                 Next
@@ -96,7 +106,7 @@ Module TestAI
             t.Stop()
             t.Dispose()
         End Try
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
         Return shown
     End Function
 End Module
