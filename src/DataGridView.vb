@@ -122,7 +122,7 @@ Public Class TDataGridView
 
     'セル貼り付け処理
     Private Sub PasteCell(ByVal tx As Integer, ByVal ty As Integer)
-        Item(tx, ty).Value = Clipboard.GetText(TextDataFormat.CommaSeparatedValue)
+        Item(tx, ty).Value = Clipboard.GetText()
     End Sub
 
     Public Function GetWidth() As Integer

@@ -395,7 +395,7 @@ Partial Public Class SettingWin
         row = opt.Rows.Find("BOOST_SKILL_TYPE2")
         ComboBox521.SelectedIndex = 0
         If row IsNot Nothing Then
-            For i = 0 To 10
+            For i = 0 To 13
                 If sk_bst(0, i) = row("Value").ToString Then
                     ComboBox521.SelectedIndex = i
                 End If

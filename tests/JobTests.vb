@@ -149,13 +149,10 @@ Public Class JobTests
     <Fact>
     Sub Job08_CompanionSettings()
         Dim w = Start()
-        WriteText("ai_option_1.ini", "ATTACK_SKILL_LEVEL1 = 3", "LIMITSP_USE_BOOST = 20", "HEAL_SKILL_TYPE = 8001", "BOOST_SKILL_TYPE = 8002")
+        WriteText("ai_option_1.ini", "ATTACK_SKILL_LEVEL1 = 3", "LIMITSP_USE_BOOST = 20", "HEAL_SKILL_TYPE = 8001", "BOOST_SKILL_TYPE = 8002",
+                  "BOOST_SKILL_TYPE2 = 8023")
         Dim before = {Ini("ai_option.ini"), Ini("ai_option_1.ini")}
-        Drive(Sub() w.Button1.PerformClick(),
-              Sub(f)
-                  Dim s = CType(f, SettingWin)
-                  s.ComboBox1.SelectedIndex = 0
-                  s.Button2.PerformClick()
+        Settings(Sub(s)
                   Assert.True(s.TabControl1.Visible)
                   Assert.Equal("治癒の手", s.ComboBox401.Text)
                   Assert.Equal("緊急回避", s.ComboBox501.Text)
@@ -177,11 +174,7 @@ Public Class JobTests
     <Fact>
     Sub Job09_SkillReplace()
         Dim w = Start()
-        Drive(Sub() w.Button1.PerformClick(),
-              Sub(f)
-                  Dim s = CType(f, SettingWin)
-                  s.ComboBox1.SelectedIndex = 0
-                  s.Button2.PerformClick()
+        Settings(Sub(s)
                   Drop(s.LabelA11, "カプリス")
                   Drop(s.LabelA12, "植物探索")
                   s.NumericUpDownA11.Value = 3
@@ -196,11 +189,7 @@ Public Class JobTests
         Dim w = Start()
         Dim live = Path.Combine(AI, "ai_option.ini")
         Dim original = File.ReadAllText(live)
-        Dim shown = Drive(Sub() w.Button1.PerformClick(),
-              Sub(f)
-                  Dim s = CType(f, SettingWin)
-                  s.ComboBox1.SelectedIndex = 0
-                  s.Button2.PerformClick()
+        Dim shown = Settings(Sub(s)
                   s.TabControl1.SelectedTab = s.TabPage7
                   Assert.Equal("<<未登録>>", s.RBC03.Text)
                   s.RBC02.Checked = True
@@ -226,11 +215,7 @@ Public Class JobTests
         Dim w = Start()
         Dim live = Path.Combine(AI, "ai_option.ini")
         Dim original = File.ReadAllText(live)
-        Drive(Sub() w.Button1.PerformClick(),
-              Sub(f)
-                  Dim s = CType(f, SettingWin)
-                  s.ComboBox1.SelectedIndex = 0
-                  s.Button2.PerformClick()
+        Settings(Sub(s)
                   s.TabControl1.SelectedTab = s.TabPage7
                   s.RBC01.Checked = True
                   s.BTNC01.PerformClick()
@@ -280,11 +265,17 @@ Public Class JobTests
                   ee.dg2.EditingControl.Text = "8"
                   ee.dg2.CurrentCell = row.Cells(3)
                   Assert.Equal("8", row.Cells(2).Value.ToString())
+                  ' Ctrl+C / Ctrl+V copy the priority to 1002; Delete empties 1500's skill level, which drops it from the file.
+                  ee.dg2.CurrentCell = row.Cells(2)
+                  Raise(ee.dg2, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.C))
+                  ee.dg2.CurrentCell = ee.dg2(2, 0)
+                  Raise(ee.dg2, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.V))
+                  ee.dg2.CurrentCell = ee.dg2(6, 6)
+                  Raise(ee.dg2, "OnKeyDown", New KeyEventArgs(Keys.Delete))
                   ee.BSave.PerformClick()
               End Sub)
         Assert.Equal({"0 から9 の値を設定してください。"}, shown)
-        Assert.Contains("1007 = 0 , 0 , 8 , 0", ReadText("vs_enemy_1.ini"))
-        Assert.Contains("1500 = 0 , 1 , 3 , 0", ReadText("vs_enemy_1.ini"))
+        Assert.Equal("1002 = 10321 , 3 , 21108 , 50" & vbCrLf & "1007 = 0 , 0 , 8 , 0" & vbCrLf, ReadText("vs_enemy_1.ini"))
         Assert.Contains("MobName[1500]=[[nil]]", ReadText("lib/mobname.lua"))
         Assert.Contains("AlviVel : ！設定", File.ReadAllText(Path.Combine(AI, "..", "..", "Chat", "Chat_AlviVel.txt"), SJIS))
     End Sub

@@ -65,6 +65,17 @@ Module TestAI
         Return File.ReadAllText(Path.Combine(AI, name), SJIS)
     End Function
 
+    ''' <summary>Opens ﾎﾑ設定 from the running window, loads companion type 1 and hands it to act.</summary>
+    Function Settings(act As Action(Of SettingWin)) As List(Of String)
+        Return Drive(Sub() Running.Button1.PerformClick(),
+                     Sub(f)
+                         Dim s = CType(f, SettingWin)
+                         s.ComboBox1.SelectedIndex = 0
+                         s.Button2.PerformClick()
+                         act(s)
+                     End Sub)
+    End Function
+
     ''' <summary>
     ''' Runs start; each message box it shows is answered with the first of answers that it
     ''' offers and its text is returned; each other modal form is handed to onDialog, then closed.
