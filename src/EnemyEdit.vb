@@ -15,7 +15,7 @@ Public Class EnemyEdit
     Private currenthom As Integer = 0
     Private sFpass As String
     ''' <summary>
-    ''' Row index of the last search hit, or 0 when no hit is current.
+    ''' Row index of the last search hit, or -1 when no hit is current.
     ''' </summary>
     Private sPos As Integer
     Private bImeUsed As Boolean
@@ -119,7 +119,7 @@ Public Class EnemyEdit
         Else
             ComboBox2.SelectedIndex = 0
         End If
-        sPos = 0
+        sPos = -1
 
     End Sub
 
@@ -511,8 +511,8 @@ Public Class EnemyEdit
         ' the name column.
         If IsNumeric(TextBox1.Text) Then col = 0
         hit = False
-        ' The search starts one row past the last hit in the chosen direction. sPos starts at 0
-        ' and returns to 0 after a miss.
+        ' The search starts one row past the last hit in the chosen direction. sPos starts at -1
+        ' and returns to -1 after a miss, so a new downward search begins at row 0.
         sstart = IIf(down, sPos + 1, sPos - 1)
         ' A downward search stops at Rows.Count - 2, one row short of the last grid row. An upward
         ' search stops at row 0.
@@ -540,7 +540,7 @@ Public Class EnemyEdit
             End If
         Else
             MsgBox("リストの最後まで検索しました。")
-            sPos = 0
+            sPos = -1
         End If
 
     End Sub

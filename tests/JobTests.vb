@@ -282,20 +282,14 @@ Public Class JobTests
 
     <Fact>
     Sub Job13_CopyToEvolvedType()
-        Dim w = Start()
-        WriteText("vs_enemy_9.ini", "1002 = 10321 , 3 , 21105 , 50")
-        Dim shown = Drive(Sub() w.Button3.PerformClick(),
-              Sub(f)
-                  If TypeOf f Is SelHomtype Then
-                      CType(f, SelHomtype).ListBox1.SelectedIndex = 2
-                      CType(f, SelHomtype).Button1.PerformClick()
-                      Return
-                  End If
-                  Dim ee = CType(f, EnemyEdit)
-                  ee.ComboBox2.SelectedIndex = 8
-                  ee.BLoad.PerformClick()
-                  ee.BCopy.PerformClick()
-              End Sub)
+        Start()
+        WriteText("vs_enemy_1.ini", "1002 = 10321 , 3 , 21105 , 50")
+        Assert.Equal({"現在の学習データを、進化先ホムデータに適用します。よろしいですか？", "コピーしました。"}, CopyLearning(0, Nothing))
+        Assert.Equal(ReadText("vs_enemy_1.ini"), ReadText("vs_enemy_9.ini"))
+        Dim shown = CopyLearning(8, Nothing, Sub(d)
+                                                 d.ListBox1.SelectedIndex = 2
+                                                 d.Button1.PerformClick()
+                                             End Sub)
         Assert.Equal({"コピーしました。"}, shown)
         Assert.Equal(ReadText("vs_enemy_9.ini"), ReadText("vs_enemy_50.ini"))
     End Sub

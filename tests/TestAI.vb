@@ -77,8 +77,29 @@ Module TestAI
     End Function
 
     ''' <summary>
-    ''' Runs start; each message box it shows is answered with the first of answers that it
-    ''' offers and its text is returned; each other modal form is handed to onDialog, then closed.
+    ''' Opens 敵学習 from the running window, loads the type at index and presses コピー once for each
+    ''' pick (at least once); each pick answers the SelHomtype dialog that the copy may open.
+    ''' </summary>
+    Function CopyLearning(index As Integer, answers As String(), ParamArray picks As Action(Of SelHomtype)()) As List(Of String)
+        Dim queue As New Queue(Of Action(Of SelHomtype))(picks)
+        Return Drive(Sub() Running.Button3.PerformClick(),
+                     Sub(f)
+                         If TypeOf f Is SelHomtype Then
+                             queue.Dequeue()(CType(f, SelHomtype))
+                             Return
+                         End If
+                         Dim ee = CType(f, EnemyEdit)
+                         ee.ComboBox2.SelectedIndex = index
+                         ee.BLoad.PerformClick()
+                         For i As Integer = 1 To Math.Max(picks.Length, 1)
+                             ee.BCopy.PerformClick()
+                         Next
+                     End Sub, answers)
+    End Function
+
+    ''' <summary>
+    ''' Runs start; each message box it shows is answered with the first of answers (OK, Yes) that
+    ''' it offers and its text is returned; each other modal form is handed to onDialog, then closed.
     ''' </summary>
     Function Drive(start As Action, Optional onDialog As Action(Of Form) = Nothing,
                    Optional answers As String() = Nothing) As List(Of String)
@@ -96,16 +117,17 @@ Module TestAI
                     If f.GetType().Name = "MessageBoxForm" Then
                         shown.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f).ToString())
                         Dim buttons = CType(box.GetValue(f), Button()).Where(Function(b) b IsNot Nothing)
-                        buttons.First(Function(b) answers.Contains(b.Text)).PerformClick()
+                        buttons.First(Function(b) b.Text = answers.First(Function(a) buttons.Any(Function(x) x.Text = a))).PerformClick()
                     Else
                         Dim dialog = f
+                        Dim result = f.DialogResult
                         f.BeginInvoke(Sub()
                                           Try
                                               If onDialog IsNot Nothing Then onDialog(dialog)
                                           Catch ex As Exception
                                               failure = ex
                                           End Try
-                                          If dialog.Visible AndAlso dialog.DialogResult = DialogResult.None Then dialog.Close()
+                                          If dialog.Visible AndAlso dialog.DialogResult = result Then dialog.Close()
                                       End Sub)
                     End If
                 Next
