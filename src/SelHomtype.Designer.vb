@@ -40,7 +40,6 @@ Partial Class SelHomtype
         'ListBox1
         '
         Me.ListBox1.FormattingEnabled = True
-        Me.ListBox1.ItemHeight = 12
         Me.ListBox1.Items.AddRange(New Object() {"エイラ", "バリエリ", "セラ", "ディータ", "エレノア"})
         Me.ListBox1.Location = New System.Drawing.Point(12, 28)
         Me.ListBox1.Name = "ListBox1"
@@ -82,7 +81,7 @@ Partial Class SelHomtype
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "SelHomtype"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "コピー先の選択"
         Me.ResumeLayout(False)
         Me.PerformLayout()

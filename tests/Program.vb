@@ -15,8 +15,6 @@ Module Program
                                       Console.WriteLine("FAIL " & info.TestDisplayName & ": " & info.ExceptionMessage & vbLf & info.ExceptionStackTrace)
                                   End Sub
             runner.OnExecutionComplete = Sub(info) finished.Set()
-            Dim only = Environment.GetEnvironmentVariable("ONLY")
-            If only IsNot Nothing Then runner.TestCaseFilter = Function(tc) tc.DisplayName.Contains(only)
             runner.Start()
             finished.WaitOne()
             While runner.Status <> AssemblyRunnerStatus.Idle
