@@ -148,17 +148,17 @@ Public Class JobTests
 
     <Fact>
     Sub Job08_CompanionSettings()
-        Dim w = Start()
+        Start()
         WriteText("ai_option_1.ini", "ATTACK_SKILL_LEVEL1 = 3", "LIMITSP_USE_BOOST = 20", "HEAL_SKILL_TYPE = 8001", "BOOST_SKILL_TYPE = 8002",
                   "BOOST_SKILL_TYPE2 = 8023")
         Dim before = {Ini("ai_option.ini"), Ini("ai_option_1.ini")}
         Settings(Sub(s)
-                  Assert.True(s.TabControl1.Visible)
-                  Assert.Equal("治癒の手", s.ComboBox401.Text)
-                  Assert.Equal("緊急回避", s.ComboBox501.Text)
-                  Assert.Equal(3D, s.NumericUpDown302.Value)
-                  s.Button3.PerformClick()
-              End Sub)
+            Assert.True(s.TabControl1.Visible)
+            Assert.Equal("治癒の手", s.ComboBox401.Text)
+            Assert.Equal("緊急回避", s.ComboBox501.Text)
+            Assert.Equal(3D, s.NumericUpDown302.Value)
+            s.Button3.PerformClick()
+        End Sub)
         Dim after = {Ini("ai_option.ini"), Ini("ai_option_1.ini")}
         ' Both files receive the merged set: the main file keeps its values where the type file has none.
         For i As Integer = 0 To 1
@@ -173,39 +173,39 @@ Public Class JobTests
 
     <Fact>
     Sub Job09_SkillReplace()
-        Dim w = Start()
+        Start()
         Settings(Sub(s)
-                  Drop(s.LabelA11, "カプリス")
-                  Drop(s.LabelA12, "植物探索")
-                  s.NumericUpDownA11.Value = 3
-                  s.Button3.PerformClick()
-              End Sub)
+            Drop(s.LabelA11, "カプリス")
+            Drop(s.LabelA12, "植物探索")
+            s.NumericUpDownA11.Value = 3
+            s.Button3.PerformClick()
+        End Sub)
         Dim opt = Ini("ai_option_1.ini")
         Assert.Equal({"8013", "6", "3"}, {opt.GetString("REPLACE_SKILL1"), opt.GetString("REPLACE_MODE1"), opt.GetString("REPLACE_LEVEL1")})
     End Sub
 
     <Fact>
     Sub Job10_BackupSlots()
-        Dim w = Start()
+        Start()
         Dim live = Path.Combine(AI, "ai_option.ini")
         Dim original = File.ReadAllText(live)
         Dim shown = Settings(Sub(s)
-                  s.TabControl1.SelectedTab = s.TabPage7
-                  Assert.Equal("<<未登録>>", s.RBC03.Text)
-                  s.RBC02.Checked = True
-                  Assert.False(s.BTNC02.Enabled Or s.BTNC03.Enabled)
-                  s.TBC01.Text = "テスト"
-                  s.BTNC01.PerformClick()
-                  Assert.True(File.Exists(Path.Combine(AI, "backup", "backup01", "ai_option_1.ini")))
-                  Assert.StartsWith("0,<<未登録>>" & vbCrLf & "1,テスト" & vbCrLf, ReadText("backup.ini"))
-                  File.WriteAllText(live, "VER_INIT = 10" & vbCrLf)
-                  s.BTNC02.PerformClick()
-                  Assert.Equal(original, File.ReadAllText(live))
-                  s.BTNC03.PerformClick()
-                  Assert.False(File.Exists(Path.Combine(AI, "backup", "backup01", "ai_option.ini")))
-                  Assert.StartsWith("0,<<未登録>>" & vbCrLf & "0,<<未登録>>" & vbCrLf, ReadText("backup.ini"))
-                  Assert.False(s.BTNC02.Enabled Or s.BTNC03.Enabled)
-              End Sub)
+            s.TabControl1.SelectedTab = s.TabPage7
+            Assert.Equal("<<未登録>>", s.RBC03.Text)
+            s.RBC02.Checked = True
+            Assert.False(s.BTNC02.Enabled Or s.BTNC03.Enabled)
+            s.TBC01.Text = "テスト"
+            s.BTNC01.PerformClick()
+            Assert.True(File.Exists(Path.Combine(AI, "backup", "backup01", "ai_option_1.ini")))
+            Assert.StartsWith("0,<<未登録>>" & vbCrLf & "1,テスト" & vbCrLf, ReadText("backup.ini"))
+            File.WriteAllText(live, "VER_INIT = 10" & vbCrLf)
+            s.BTNC02.PerformClick()
+            Assert.Equal(original, File.ReadAllText(live))
+            s.BTNC03.PerformClick()
+            Assert.False(File.Exists(Path.Combine(AI, "backup", "backup01", "ai_option.ini")))
+            Assert.StartsWith("0,<<未登録>>" & vbCrLf & "0,<<未登録>>" & vbCrLf, ReadText("backup.ini"))
+            Assert.False(s.BTNC02.Enabled Or s.BTNC03.Enabled)
+        End Sub)
         Assert.Equal({"バックアップしました。", "現在の設定を上書きします。リストアしていいですか？", "リストアしました。",
                       "本当に削除してしていいですか？", "削除しました。"}, shown)
     End Sub
@@ -216,21 +216,21 @@ Public Class JobTests
         Dim live = Path.Combine(AI, "ai_option.ini")
         Dim original = File.ReadAllText(live)
         Settings(Sub(s)
-                  s.TabControl1.SelectedTab = s.TabPage7
-                  s.RBC01.Checked = True
-                  s.BTNC01.PerformClick()
-                  File.WriteAllText(live, original.Replace("IN_THRESH_FOR_PASSIVE = 90", "IN_THRESH_FOR_PASSIVE = 50"))
-                  s.RBC02.Checked = True
-                  s.BTNC01.PerformClick()
-                  s.RBC01.Checked = True
-                  s.RBC02.Checked = True
-                  Assert.True(s.BTNC04.Enabled)
-                  File.WriteAllText(live, original.Replace("IN_THRESH_FOR_PASSIVE = 90", "IN_THRESH_FOR_PASSIVE = 70"))
-                  s.NUMC01.Value = 2
-                  s.BTNC04.PerformClick()
-                  Assert.Equal(50D, s.NumericUpDown101.Value)
-                  Assert.Equal(DateTime.Now.AddHours(2).ToString("yyyy/MM/dd hh:mm"), s.LblC04.Text)
-              End Sub)
+            s.TabControl1.SelectedTab = s.TabPage7
+            s.RBC01.Checked = True
+            s.BTNC01.PerformClick()
+            File.WriteAllText(live, original.Replace("IN_THRESH_FOR_PASSIVE = 90", "IN_THRESH_FOR_PASSIVE = 50"))
+            s.RBC02.Checked = True
+            s.BTNC01.PerformClick()
+            s.RBC01.Checked = True
+            s.RBC02.Checked = True
+            Assert.True(s.BTNC04.Enabled)
+            File.WriteAllText(live, original.Replace("IN_THRESH_FOR_PASSIVE = 90", "IN_THRESH_FOR_PASSIVE = 70"))
+            s.NUMC01.Value = 2
+            s.BTNC04.PerformClick()
+            Assert.Equal(50D, s.NumericUpDown101.Value)
+            Assert.Equal(DateTime.Now.AddHours(2).ToString("yyyy/MM/dd hh:mm"), s.LblC04.Text)
+        End Sub)
         Dim ticks = Ini("AlviVel.ini").GetInt64("AUTO_RESTORE")
         Assert.InRange(ticks, DateTime.Now.AddHours(2).AddMinutes(-1).Ticks, DateTime.Now.AddHours(2).Ticks)
         Pump(300)

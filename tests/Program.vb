@@ -1,5 +1,3 @@
-Imports Xunit.Runners
-
 ' Runs this assembly's tests in-process with no arguments, so MainWin starts as a user starts it.
 Module Program
     Function Main() As Integer

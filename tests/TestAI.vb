@@ -1,5 +1,3 @@
-Imports System.Text
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
