@@ -128,7 +128,7 @@ Public Class TDataGridView
     Public Function GetWidth() As Integer
         Dim count As Integer = 0
 
-        While Item(count, 1).Value.ToString() <> ""
+        While count < ColumnCount AndAlso Convert.ToString(Item(count, 1).Value) <> ""
             count = count + 1
         End While
 
@@ -138,7 +138,7 @@ Public Class TDataGridView
     Public Function GetHeight() As Integer
         Dim count As Integer = 0
 
-        While Item(0, count).Value.ToString() <> ""
+        While count < RowCount AndAlso Convert.ToString(Item(0, count).Value) <> ""
             count = count + 1
         End While
 

@@ -218,7 +218,7 @@ Public Class EnemyEdit
         '各値についてチェックを行う
         If e.ColumnIndex = 2 Then
             '優先度
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Integer.Parse(e.FormattedValue.ToString) < 0 Or Integer.Parse(e.FormattedValue.ToString) > 9
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -229,7 +229,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 3 Then
             '能動/受動
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Not (Integer.Parse(e.FormattedValue.ToString) = 0 Or Integer.Parse(e.FormattedValue.ToString) = 1)
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -240,7 +240,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 4 Then
             '白兵/射撃
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Not (Integer.Parse(e.FormattedValue.ToString) = 0 Or Integer.Parse(e.FormattedValue.ToString) = 1)
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -251,7 +251,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 5 Then
             'スキル使用率
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Integer.Parse(e.FormattedValue.ToString) < 0 Or Integer.Parse(e.FormattedValue.ToString) > 9
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -262,7 +262,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 6 Then
             'スキルレベル
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Integer.Parse(e.FormattedValue.ToString) < 0 Or Integer.Parse(e.FormattedValue.ToString) > 5
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -273,7 +273,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 7 Then
             '詠唱反応
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Integer.Parse(e.FormattedValue.ToString) < 0 Or Integer.Parse(e.FormattedValue.ToString) > 4
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -284,7 +284,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 8 Then
             '同時攻撃
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Not (Integer.Parse(e.FormattedValue.ToString) = 0 Or Integer.Parse(e.FormattedValue.ToString) = 1)
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -295,7 +295,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 9 Then
             '初撃スキル
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Not (Integer.Parse(e.FormattedValue.ToString) = 0 Or Integer.Parse(e.FormattedValue.ToString) = 1)
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -306,8 +306,8 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 10 Then
             'スキル選択
-            If IsNumeric(e.FormattedValue) = True Then
-                b = Not (Integer.Parse(e.FormattedValue.ToString) >= 0 Or Integer.Parse(e.FormattedValue.ToString) <= 2)
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
+                b = Not (Integer.Parse(e.FormattedValue.ToString) >= 0 And Integer.Parse(e.FormattedValue.ToString) <= 2)
             Else
                 b = e.FormattedValue.ToString <> ""
             End If
@@ -317,7 +317,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 11 Then
             'スキル選択率
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Not (Integer.Parse(e.FormattedValue.ToString) >= 0 And Integer.Parse(e.FormattedValue.ToString) <= 100)
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -328,7 +328,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 12 Then
             'スキル回数制限
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Not (Integer.Parse(e.FormattedValue.ToString) = 0 Or Integer.Parse(e.FormattedValue.ToString) = 1)
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -339,7 +339,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 13 Then
             '特殊制限
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Not (Integer.Parse(e.FormattedValue.ToString) >= 0 And Integer.Parse(e.FormattedValue.ToString) <= 2)
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -350,7 +350,7 @@ Public Class EnemyEdit
             End If
         ElseIf e.ColumnIndex = 14 Then
             '範囲攻撃禁止設定
-            If IsNumeric(e.FormattedValue) = True Then
+            If Integer.TryParse(e.FormattedValue.ToString, Nothing) = True Then
                 b = Not (Integer.Parse(e.FormattedValue.ToString) = 0 Or Integer.Parse(e.FormattedValue.ToString) = 1)
             Else
                 b = e.FormattedValue.ToString <> ""
@@ -519,10 +519,10 @@ Public Class EnemyEdit
         Dim j As Integer = IIf(down, dg2.Rows.Count - 2, 0)
         Dim k As Integer = IIf(down, 1, -1)
         For i = sstart To j Step k
-            ' The search text is used as a regular expression, so characters such as "." or "("
-            ' keep their regex meaning inside a name search.
+            ' The search text is matched as plain text, so characters such as "." or "(" in a
+            ' name search stand for themselves.
             If System.Text.RegularExpressions.Regex.IsMatch _
-                    (dg2.Rows(i).Cells(col).Value.ToString, TextBox1.Text) Then
+                    (dg2.Rows(i).Cells(col).Value.ToString, System.Text.RegularExpressions.Regex.Escape(TextBox1.Text)) Then
                 hit = True
                 Exit For
             End If

@@ -54,6 +54,7 @@ Public Class FriendWin
     ''' </summary>
     Private Sub LoadFriend()
         Cover.Visible = True
+        BSave.Enabled = False
         Try
             ' Mono's grid drops the last row added to the bound table while the new-row line is on.
             dg1.AllowUserToAddRows = False
@@ -151,9 +152,9 @@ Public Class FriendWin
         Dim tgt As String = ""
 
         ' MultiSelect is False, so this takes the ID from column 0 of the selected row. With no
-        ' selection, tgt stays empty.
+        ' selection, or on the empty line for a new friend, tgt stays empty.
         For Each cl In dg1.SelectedCells
-            tgt = dg1.Item(0, cl.RowIndex).Value.ToString
+            tgt = Convert.ToString(dg1.Item(0, cl.RowIndex).Value)
         Next
 
         ret = MsgBox("元に戻せません。本当に削除しますか？", MsgBoxStyle.YesNo)

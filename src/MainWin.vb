@@ -517,11 +517,11 @@ Public Class MainWin
         End If
         opTime = File.GetLastWriteTime(MeOpt.GetString("MSG_PATH") & "message.txt")
         ' Any change in the write time re-parses, not only a newer one. dtLastTime starts at its
-        ' default, so the first tick always parses. It is updated even if PurseMessage could not
-        ' open the file.
+        ' default, so the first tick always parses. PurseMessage resets it when it could not open
+        ' the file, so the next tick tries again.
         If opTime.Subtract(dtLastTime).TotalMilliseconds <> 0 Then
-            PurseMessage()
             dtLastTime = opTime
+            PurseMessage()
         End If
 
         UpdateMessage()
@@ -556,6 +556,7 @@ Public Class MainWin
         Try
             fReader = File.OpenText(MeOpt.GetString("MSG_PATH") & "message.txt")
         Catch
+            dtLastTime = Nothing
             Exit Sub
         End Try
 

@@ -193,18 +193,20 @@ Partial Public Class SettingWin
         ' which covers the tabs again, so the lines that uncover them must come after it.
         If 1 <= currenthom And currenthom <= 16 Then
             ComboBox1.SelectedIndex = currenthom - 1
-            LoadIni()
-            RBC01.Select()
-            Button3.Enabled = True
-            Cover.Visible = False
-            TabControl1.Visible = True
+            If LoadIni() Then
+                RBC01.Select()
+                Button3.Enabled = True
+                Cover.Visible = False
+                TabControl1.Visible = True
+            End If
         ElseIf 48 <= currenthom And currenthom <= 52 Then
             ComboBox1.SelectedIndex = currenthom - 32
-            LoadIni()
-            RBC01.Select()
-            Button3.Enabled = True
-            Cover.Visible = False
-            TabControl1.Visible = True
+            If LoadIni() Then
+                RBC01.Select()
+                Button3.Enabled = True
+                Cover.Visible = False
+                TabControl1.Visible = True
+            End If
         Else
             ComboBox1.SelectedIndex = 0
         End If
@@ -231,7 +233,11 @@ Partial Public Class SettingWin
     End Sub
 
     'Iniファイルの読み込み
-    Private Sub LoadIni()
+    ''' <summary>
+    ''' Returns False when a file is missing or cannot be read; the controls are then left as they
+    ''' were, and the callers keep the editor covered.
+    ''' </summary>
+    Private Function LoadIni() As Boolean
         Dim sel As Integer
         Dim temp As Long
         Dim row As DataRow
@@ -241,9 +247,7 @@ Partial Public Class SettingWin
             opt.Clear()
             If Not opt.LoadOpt(TextBox6.Text & "\ai_option.ini") Then
                 StatusLabel.Text = "ai_option.ini ファイルがありません。"
-                ' Returning here leaves every control holding its previous values. Only the status
-                ' label reports the missing file.
-                Exit Sub
+                Return False
             End If
             ' This is the inverse of the mapping in SettingWin_Load. Item 16 gives sel 17, and 17
             ' + 31 = 48, so the file read is ai_option_48.ini.
@@ -251,11 +255,12 @@ Partial Public Class SettingWin
             If sel > 16 Then sel += 31
             If Not opt.LoadOpt(TextBox6.Text & "\ai_option_" & sel.ToString & ".ini") Then
                 StatusLabel.Text = "ai_option_" & sel.ToString & ".ini ファイルがありません。"
-                Exit Sub
+                Return False
             End If
             chat.Load()
         Catch
             MsgBox("読み込み失敗。再挑戦してみてください。")
+            Return False
         End Try
 
         '環境設定
@@ -561,20 +566,21 @@ Partial Public Class SettingWin
                 LblC04.Text = "<<自動リストアなし>>"
             Else
                 ' A future tick count is shown as its local date and time.
-                LblC04.Text = New DateTime(temp).ToString("yyyy/MM/dd hh:mm")
+                LblC04.Text = New DateTime(temp).ToString("yyyy/MM/dd HH:mm")
             End If
         Catch
             MsgBox("読み込み失敗。再挑戦してみてください。")
         End Try
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     '''  ロード実行
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' These are the same steps SettingWin_Load runs after a valid type; the tabs become usable
-        ' only after LoadIni.
-        LoadIni()
+        ' only after LoadIni has read the files.
+        If Not LoadIni() Then Exit Sub
         RBC01.Select()
         Button3.Enabled = True
         Cover.Visible = False

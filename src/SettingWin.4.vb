@@ -450,7 +450,7 @@ Partial Public Class SettingWin
                 Me.RichTextBox8.Text = "Chatコマンドを許可するアルケミの名前です。これを設定したアルケミからのみChatコマンドは有効です。"
             Case Me.Label26.Name
                 Me.RichTextBox8.Text = "保存されたチャットファイルをチェックする詳細タイミング。動作負荷が気になる場合、大きく設定してください。単位はAIサイクル（約140～200msec)"
-            Case Me.CheckBox903.Name
+            Case Me.NumericUpDown801.Name
                 Me.RichTextBox8.Text = "保存されたチャットファイルをチェックする詳細タイミング。動作負荷が気になる場合、大きく設定してください。単位はAIサイクル（約140～200msec)"
             Case Else
                 Me.RichTextBox8.Text = ""

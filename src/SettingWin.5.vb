@@ -37,7 +37,7 @@ Partial Public Class SettingWin
 
         End If
     End Sub
-    Private sub TabPage9_default(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage8.MouseHover
+    Private sub TabPage9_default(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage9.MouseHover
         RichTextBox999.Text = ""
     End Sub
 #End Region
@@ -393,7 +393,7 @@ Partial Public Class SettingWin
         If dt.Ticks <= System.DateTime.Now.Ticks Then
             LblC04.Text = "<<自動リストアなし>>"
         Else
-            LblC04.Text = dt.ToString("yyyy/MM/dd hh:mm")
+            LblC04.Text = dt.ToString("yyyy/MM/dd HH:mm")
         End If
         MsgBox("一時リストアしました。")
     End Sub
@@ -495,25 +495,28 @@ Public Class cCom
 
         Dim sr As New System.IO.StreamReader(fname, System.Text.Encoding.GetEncoding("shift_jis"))
         cmt = ""
-        While sr.Peek() <> -1
-            txt1 = sr.ReadLine()
-            buffer = fileCode.GetBytes(txt1)
-            ' The line was already decoded as Shift_JIS, so going through code page 932 again
-            ' gives back the same text for characters that code page holds.
-            txt2 = fileCodeUnicode.GetString(System.Text.Encoding.Convert(fileCode, fileCodeUnicode, buffer))
-            If Not txt2 = "" Then
-                If txt2.Substring(0, 1) = "-" Then
-                    cmt = cmt & txt2 & vbCrLf
-                Else
-                    If txt2.IndexOf(",") <> -1 Then
-                        datas = txt2.Split(New Char() {","c})
-                        SetRow(Integer.Parse(datas(0)), datas(1), datas(2), datas(3), datas(4))
-                        cmt = ""
+        Try
+            While sr.Peek() <> -1
+                txt1 = sr.ReadLine()
+                buffer = fileCode.GetBytes(txt1)
+                ' The line was already decoded as Shift_JIS, so going through code page 932 again
+                ' gives back the same text for characters that code page holds.
+                txt2 = fileCodeUnicode.GetString(System.Text.Encoding.Convert(fileCode, fileCodeUnicode, buffer))
+                If Not txt2 = "" Then
+                    If txt2.Substring(0, 1) = "-" Then
+                        cmt = cmt & txt2 & vbCrLf
+                    Else
+                        If txt2.IndexOf(",") <> -1 Then
+                            datas = txt2.Split(New Char() {","c})
+                            SetRow(Integer.Parse(datas(0)), datas(1), datas(2), datas(3), datas(4))
+                            cmt = ""
+                        End If
                     End If
                 End If
-            End If
-        End While
-        sr.Close()
+            End While
+        Finally
+            sr.Close()
+        End Try
         rc = True
         Return rc
     End Function

@@ -214,49 +214,52 @@ Public Class cEnemy
 
         sr = New System.IO.StreamReader(fname, System.Text.Encoding.GetEncoding("shift_jis"))
         wcomment = ""
-        While sr.Peek() <> -1
-            cline = sr.ReadLine()
+        Try
+            While sr.Peek() <> -1
+                cline = sr.ReadLine()
 
-            byteddata = jenc.GetBytes(cline)
-            realline = uenc.GetString(System.Text.Encoding.Convert(jenc, uenc, byteddata))
+                byteddata = jenc.GetBytes(cline)
+                realline = uenc.GetString(System.Text.Encoding.Convert(jenc, uenc, byteddata))
 
-            If realline <> "" Then
-                ' Lines starting with "#" are comment lines and produce no row.
-                If realline.Substring(0, 1) <> "#" Then
-                    iLoc = realline.IndexOf("=")
-                    If iLoc <> -1 Then
-                        ' Cuts off the one character before "=", matching the space SaveOpt
-                        ' writes in "ID = ". The line needs at least one character before "=".
-                        id = realline.Substring(0, iLoc - 1).Trim
-                        sparam = realline.Substring(iLoc + 1, realline.Length - iLoc - 1).Trim.Split(",")
-                        ' Unpacks the four comma fields. Field 0 holds Skill, SLevel, vCast,
-                        ' STimes and SArea as its ones to ten-thousands digits. Field 1 holds
-                        ' Active as its lowest bit and CC above it. Field 2 holds Priority,
-                        ' Same, First, SSelect and SBlock as its ones to ten-thousands digits.
-                        ' Field 3 is SRate. For "1002 = 10321 , 3 , 21105 , 50" this gives
-                        ' Skill 1, SLevel 2, vCast 3, STimes 0, SArea 1, Active 1, CC 1,
-                        ' Priority 5, Same 0, First 1, SSelect 1, SBlock 2 and SRate 50.
-                        ' Arguments follow SetRow's order, where SRate comes before STimes and
-                        ' SArea. Integer.Parse accepts the spaces left around each comma.
-                        SetRow(Integer.Parse(id), "", (Integer.Parse(sparam(2)) Mod 10).ToString(), _
-                               (Integer.Parse(sparam(1)) Mod 2).ToString(), Int(Integer.Parse(sparam(1)) / 2).ToString(), _
-                                (Integer.Parse(sparam(0)) Mod 10).ToString(), ((Int(Integer.Parse(sparam(0)) / 10)) Mod 10).ToString(), _
-                                ((Int(Integer.Parse(sparam(0)) / 100)) Mod 10).ToString(), _
-                                  ((Int(Integer.Parse(sparam(2)) / 10)) Mod 10).ToString(), _
-                                  ((Int(Integer.Parse(sparam(2)) / 100)) Mod 10).ToString(), _
-                                  ((Int(Integer.Parse(sparam(2)) / 1000)) Mod 10).ToString(), _
-                                  ((Int(Integer.Parse(sparam(2)) / 10000)) Mod 10).ToString(), _
-                                  Int(Integer.Parse(sparam(3))).ToString(), _
-                               ((Int(Integer.Parse(sparam(0)) / 1000)) Mod 10).ToString(), ((Int(Integer.Parse(sparam(0)) / 10000)) Mod 10).ToString())
-                        wcomment = ""
+                If realline <> "" Then
+                    ' Lines starting with "#" are comment lines and produce no row.
+                    If realline.Substring(0, 1) <> "#" Then
+                        iLoc = realline.IndexOf("=")
+                        If iLoc <> -1 Then
+                            ' Cuts off the one character before "=", matching the space SaveOpt
+                            ' writes in "ID = ". The line needs at least one character before "=".
+                            id = realline.Substring(0, iLoc - 1).Trim
+                            sparam = realline.Substring(iLoc + 1, realline.Length - iLoc - 1).Trim.Split(",")
+                            ' Unpacks the four comma fields. Field 0 holds Skill, SLevel, vCast,
+                            ' STimes and SArea as its ones to ten-thousands digits. Field 1 holds
+                            ' Active as its lowest bit and CC above it. Field 2 holds Priority,
+                            ' Same, First, SSelect and SBlock as its ones to ten-thousands digits.
+                            ' Field 3 is SRate. For "1002 = 10321 , 3 , 21105 , 50" this gives
+                            ' Skill 1, SLevel 2, vCast 3, STimes 0, SArea 1, Active 1, CC 1,
+                            ' Priority 5, Same 0, First 1, SSelect 1, SBlock 2 and SRate 50.
+                            ' Arguments follow SetRow's order, where SRate comes before STimes and
+                            ' SArea. Integer.Parse accepts the spaces left around each comma.
+                            SetRow(Integer.Parse(id), "", (Integer.Parse(sparam(2)) Mod 10).ToString(), _
+                                   (Integer.Parse(sparam(1)) Mod 2).ToString(), Int(Integer.Parse(sparam(1)) / 2).ToString(), _
+                                    (Integer.Parse(sparam(0)) Mod 10).ToString(), ((Int(Integer.Parse(sparam(0)) / 10)) Mod 10).ToString(), _
+                                    ((Int(Integer.Parse(sparam(0)) / 100)) Mod 10).ToString(), _
+                                      ((Int(Integer.Parse(sparam(2)) / 10)) Mod 10).ToString(), _
+                                      ((Int(Integer.Parse(sparam(2)) / 100)) Mod 10).ToString(), _
+                                      ((Int(Integer.Parse(sparam(2)) / 1000)) Mod 10).ToString(), _
+                                      ((Int(Integer.Parse(sparam(2)) / 10000)) Mod 10).ToString(), _
+                                      Int(Integer.Parse(sparam(3))).ToString(), _
+                                   ((Int(Integer.Parse(sparam(0)) / 1000)) Mod 10).ToString(), ((Int(Integer.Parse(sparam(0)) / 10000)) Mod 10).ToString())
+                            wcomment = ""
+                        End If
+
+                    Else
+                        wcomment = wcomment & realline & vbCrLf
                     End If
-
-                Else
-                    wcomment = wcomment & realline & vbCrLf
                 End If
-            End If
-        End While
-        sr.Close()
+            End While
+        Finally
+            sr.Close()
+        End Try
 
         Return True
     End Function
@@ -292,14 +295,14 @@ Public Class cEnemy
                 If realline.Substring(0, 1) <> "-" Then
                     iLoc = realline.IndexOf("=")
                     If iLoc <> -1 Then
-                        ' Expects lines shaped like MobName[1002]=[[ポリン]]. The ID is the four
-                        ' characters after "MobName[", and the name sits between "=[[" and the
-                        ' closing "]]". For that line iLoc is 13, so the name is Substring(16,
-                        ' 21 - 13 - 5) = "ポリン".
-                        id = realline.Substring(8, 4).Trim
+                        ' Expects lines shaped like MobName[1002]=[[ポリン]]. The ID is what stands
+                        ' between "MobName[" and "]=", and the name sits between "=[[" and the
+                        ' closing "]]". For that line iLoc is 13, so the ID is Substring(8, 4) and
+                        ' the name is Substring(16, 21 - 13 - 5) = "ポリン".
+                        id = realline.Substring(8, Math.Max(iLoc - 9, 4)).Trim
                         name = realline.Substring(iLoc + 3, realline.Length - iLoc - 5).Trim
-                        ' The header line "MobName = { }" yields "= {" at this position and is
-                        ' skipped.
+                        ' The header line "MobName = { }" has its "=" at 8, so four characters
+                        ' are taken, "= {", and it is skipped.
                         If id <> "= {" Then
                             ' "nil" is how SaveMobname writes an unknown name, so it maps back
                             ' to the placeholder.
@@ -613,24 +616,27 @@ Public Class cFriend
 
         sr = New System.IO.StreamReader(fname, System.Text.Encoding.GetEncoding("shift_jis"))
 
-        While sr.Peek() <> -1
-            cline = sr.ReadLine()
+        Try
+            While sr.Peek() <> -1
+                cline = sr.ReadLine()
 
-            byteddata = jenc.GetBytes(cline)
-            realline = uenc.GetString(System.Text.Encoding.Convert(jenc, uenc, byteddata))
+                byteddata = jenc.GetBytes(cline)
+                realline = uenc.GetString(System.Text.Encoding.Convert(jenc, uenc, byteddata))
 
-            If realline <> "" Then
-                If realline.Substring(0, 1) <> "-" Then
-                    ' The extra commas guarantee at least four fields, so a short line gives
-                    ' "" for each missing one.
-                    sparam = (realline & ",,,").Split(",")
-                    SetRow(sparam(0), sparam(1), sparam(2), sparam(3))
-                    ' Returns True once any non-comment line has been read.
-                    ModFlag = True
+                If realline <> "" Then
+                    If realline.Substring(0, 1) <> "-" Then
+                        ' The extra commas guarantee at least four fields, so a short line gives
+                        ' "" for each missing one.
+                        sparam = (realline & ",,,").Split(",")
+                        SetRow(sparam(0), sparam(1), sparam(2), sparam(3))
+                        ' Returns True once any non-comment line has been read.
+                        ModFlag = True
+                    End If
                 End If
-            End If
-        End While
-        sr.Close()
+            End While
+        Finally
+            sr.Close()
+        End Try
 
         Return ModFlag
     End Function

@@ -229,7 +229,7 @@ Public Class JobTests
             s.NUMC01.Value = 2
             s.BTNC04.PerformClick()
             Assert.Equal(50D, s.NumericUpDown101.Value)
-            Assert.Equal(DateTime.Now.AddHours(2).ToString("yyyy/MM/dd hh:mm"), s.LblC04.Text)
+            Assert.Equal(DateTime.Now.AddHours(2).ToString("yyyy/MM/dd HH:mm"), s.LblC04.Text)
         End Sub)
         Dim ticks = Ini("AlviVel.ini").GetInt64("AUTO_RESTORE")
         Assert.InRange(ticks, DateTime.Now.AddHours(2).AddMinutes(-1).Ticks, DateTime.Now.AddHours(2).Ticks)
@@ -355,6 +355,12 @@ Public Class JobTests
         g.Rows.Add("a", "b", "c", "")
         g.Rows.Add("d", "e", "", "")
         g.Rows.Add("", "", "", "")
+        Assert.Equal(2, g.GetWidth())
+        Assert.Equal(2, g.GetHeight())
+        ' A grid filled to its last column, with the blank line for a new row below.
+        g = New TDataGridView With {.ColumnCount = 2}
+        g.Rows.Add("a", "b")
+        g.Rows.Add("c", "d")
         Assert.Equal(2, g.GetWidth())
         Assert.Equal(2, g.GetHeight())
     End Sub

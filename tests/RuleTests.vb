@@ -155,6 +155,12 @@ Public Class RuleTests
                   s.ComboBox1.SelectedIndex = 1
                   s.Button2.PerformClick()
                   Assert.Equal("ai_option_2.ini ファイルがありません。", s.StatusLabel.Text)
+                  Assert.False(s.Button3.Enabled Or Not s.Cover.Visible)
+                  ' A chat settings file that cannot be read stops the load as well.
+                  File.WriteAllText(Path.Combine(AI, "chatdata.txt"), "")
+                  s.ComboBox1.SelectedIndex = 0
+                  s.Button2.PerformClick()
+                  Assert.False(s.Button3.Enabled Or Not s.Cover.Visible)
               End Sub)
         Dim opt = Ini("ai_option_50.ini")
         Assert.Equal({"1234", "10"}, {opt.GetString("LIMITSP_USE_BOOST"), opt.GetString("LIMIT_MIN_SP_ATTACKSKILL")})
@@ -203,6 +209,45 @@ Public Class RuleTests
                   Assert.Equal({0, 2, 0, 2, 2, 0}, hits)
               End Sub)
         Assert.Equal({"リストの最後まで検索しました。"}, shown)
+    End Sub
+
+    <Fact>
+    Sub MonsterEditor_RefusesNonIntegersAndOtherChoices_SearchesNamesAsText()
+        Dim w = Start()
+        WriteText("vs_enemy_1.ini", "1002 = 10321 , 3 , 21105 , 50", "1500 = 0 , 1 , 3 , 0")
+        Dim shown = Drive(Sub() w.Button3.PerformClick(),
+              Sub(f)
+                  Dim ee = CType(f, EnemyEdit)
+                  ee.ComboBox2.SelectedIndex = 0
+                  ee.BLoad.PerformClick()
+                  For Each edit In {"2:1.5", "10:7"}
+                      ee.dg2.CurrentCell = ee.dg2(CInt(edit.Split(":"c)(0)), 0)
+                      ee.dg2.BeginEdit(True)
+                      ee.dg2.EditingControl.Text = edit.Split(":"c)(1)
+                      ee.dg2.CurrentCell = ee.dg2(1, 0)
+                      ee.dg2.CancelEdit()
+                  Next
+                  ee.TextBox1.Text = "(不明"
+                  Raise(ee.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                  Assert.Equal("1500", ee.dg2.SelectedRows(0).Cells(0).Value.ToString())
+              End Sub)
+        Assert.Equal({"0 から9 の値を設定してください。", "0（スキル１）、 1（スキル２）、2（スキル１，２ランダム）のいずれかを設定してください。"}, shown)
+    End Sub
+
+    <Fact>
+    Sub FriendList_NewRowDeletesNothing_FailedLoadLocksSave()
+        Dim w = Start()
+        WriteText("friend.ini", "100,太郎,1,,")
+        Drive(Sub() w.Button5.PerformClick(),
+              Sub(f)
+                  Dim fw = CType(f, FriendWin)
+                  fw.dg1.ClearSelection()
+                  fw.dg1(1, 1).Selected = True
+                  fw.Button2.PerformClick()
+                  WriteText("friend.ini", "太郎,100,1,,")
+                  fw.BLoad.PerformClick()
+                  Assert.False(fw.BSave.Enabled)
+              End Sub)
     End Sub
 
     <Fact>
