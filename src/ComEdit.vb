@@ -1,11 +1,11 @@
 Public Class ComEdit
     Dim opt As cCom
-    Dim sFpass As String
+    Dim sFpath As String
     Dim MeOpt As cOpt
     Dim comTable As New cOpt
 
     Public Sub SetPath(ByRef ps As String)
-        Me.sFpass = ps
+        Me.sFpath = ps
     End Sub
 
     Public Sub SetComList(ByRef dt As cCom)
@@ -34,18 +34,18 @@ Public Class ComEdit
 
         ' The master table is loaded first and the user table second, so any cell the user file
         ' leaves out keeps its master value.
-        Me.loadTable(sFpass & "master\cmdtable.txt")
-        If (System.IO.File.Exists(sFpass & "cmdtable.txt") = True) Then
-            Me.loadTable(sFpass & "cmdtable.txt")
+        Me.loadTable(sFpath & "master\cmdtable.txt")
+        If (System.IO.File.Exists(sFpath & "cmdtable.txt") = True) Then
+            Me.loadTable(sFpath & "cmdtable.txt")
         End If
 
 
         '一旦消して上書き
-        System.IO.File.Delete(sFpass & "cmdtable.txt")
-        System.IO.File.Copy(sFpass & "master\cmdtable.txt", sFpass & "cmdtable.txt")
+        System.IO.File.Delete(sFpath & "cmdtable.txt")
+        System.IO.File.Copy(sFpath & "master\cmdtable.txt", sFpath & "cmdtable.txt")
         ' This writes the merged table over the fresh master copy, so the user file always ends up
         ' holding the master layout with the user's values on top.
-        Me.comTable.SaveOpt(sFpass & "cmdtable.txt")
+        Me.comTable.SaveOpt(sFpath & "cmdtable.txt")
 
     End Sub
 
@@ -89,7 +89,7 @@ Public Class ComEdit
 
         ' The table is saved before the settings file and the Lua script are rebuilt, because both
         ' of those read from comTable.
-        Me.comTable.SaveOpt(sFpass & "cmdtable.txt")
+        Me.comTable.SaveOpt(sFpath & "cmdtable.txt")
 
         Me.updateMeOpt()
 
@@ -196,7 +196,7 @@ Public Class ComEdit
 
         ' The script is written in code page 932 (Shift_JIS), and any existing file is
         ' overwritten.
-        Dim cw As New IO.StreamWriter(sFpass & "initMenu.lua", False, System.Text.Encoding.GetEncoding(932))
+        Dim cw As New IO.StreamWriter(sFpath & "initMenu.lua", False, System.Text.Encoding.GetEncoding(932))
         cw.Write(strLua)
         cw.Close()
 
@@ -235,7 +235,7 @@ Public Class ComEdit
 
         ' The settings file is rewritten only if at least one message has actually changed.
         If Flag Then
-            MeOpt.SaveOpt(Me.sFpass & "AlviVel.ini")
+            MeOpt.SaveOpt(Me.sFpath & "AlviVel.ini")
         End If
     End Sub
 
@@ -248,7 +248,7 @@ Public Class ComEdit
         If ret <> 1 Then
             Exit Sub
         End If
-        Me.loadTable(sFpass & "master\cmdtable.txt")
+        Me.loadTable(sFpath & "master\cmdtable.txt")
     End Sub
 
     Private Sub Label_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles L01.DragDrop, L02.DragDrop, L03.DragDrop, L04.DragDrop, L05.DragDrop, L06.DragDrop, L07.DragDrop, L08.DragDrop, L09.DragDrop, L11.DragDrop, L12.DragDrop, L13.DragDrop, L14.DragDrop, L15.DragDrop, L16.DragDrop, L17.DragDrop, L18.DragDrop, L19.DragDrop, L27.DragDrop, L28.DragDrop, L29.DragDrop, L31.DragDrop, L32.DragDrop, L33.DragDrop, L34.DragDrop, L35.DragDrop, L36.DragDrop, L37.DragDrop, L38.DragDrop, L39.DragDrop, L91.DragDrop, L92.DragDrop, L93.DragDrop, L94.DragDrop, L95.DragDrop, L96.DragDrop, L97.DragDrop, L98.DragDrop, L99.DragDrop, L21.DragDrop, L22.DragDrop, L23.DragDrop, L24.DragDrop, L25.DragDrop, L26.DragDrop

@@ -13,7 +13,7 @@ Public Class EnemyEdit
     ''' index.
     ''' </summary>
     Private currenthom As Integer = 0
-    Private sFpass As String
+    Private sFpath As String
     ''' <summary>
     ''' Row index of the last search hit, or -1 when no hit is current.
     ''' </summary>
@@ -21,7 +21,7 @@ Public Class EnemyEdit
     Private bImeUsed As Boolean
 
     Public Sub SetPath(ByRef ps As String)
-        sFpass = ps
+        sFpath = ps
     End Sub
     Public Sub setHomID(ByVal id As Integer)
         currenthom = id
@@ -133,7 +133,7 @@ Public Class EnemyEdit
             ' The name list is written before the per-type settings, and the chat command is sent
             ' only after both saves succeed. Any exception skips the rest and is shown to the
             ' user.
-            opt.SaveMobname(sFpass & "lib\mobname.lua")
+            opt.SaveMobname(sFpath & "lib\mobname.lua")
 
             ' Combo index to file number: indexes 0 to 15 become 1 to 16, and indexes 16 to 20
             ' become 48 to 52 (for example, index 16 gives 17 + 31 = 48). This must stay the
@@ -142,7 +142,7 @@ Public Class EnemyEdit
             If iH > 16 Then
                 iH = iH + 31
             End If
-            sSave = sFpass & "\vs_enemy_" & iH.ToString & ".ini"
+            sSave = sFpath & "\vs_enemy_" & iH.ToString & ".ini"
 
             opt.SaveOpt(sSave)
             chat.ChatCommand("AlviVel : ！設定")
@@ -162,7 +162,7 @@ Public Class EnemyEdit
             ' table fills: Mono's grid drops the last added row otherwise.
             dg2.AllowUserToAddRows = False
             opt.Clear()
-            opt.LoadMobname(sFpass & "lib\mobname.lua", 0)
+            opt.LoadMobname(sFpath & "lib\mobname.lua", 0)
             ' Same index to file number mapping as BSave_Click: index 3 loads vs_enemy_4.ini, and
             ' index 18 loads vs_enemy_50.ini.
             i = ComboBox2.SelectedIndex + 1
@@ -171,7 +171,7 @@ Public Class EnemyEdit
             End If
             ' If the file is missing, the method exits before Save is enabled and the Cover is
             ' hidden, so a missing file cannot be overwritten from an empty table.
-            If opt.LoadOpt(sFpass & "\vs_enemy_" & i.ToString & ".ini") = False Then
+            If opt.LoadOpt(sFpath & "\vs_enemy_" & i.ToString & ".ini") = False Then
                 StatusLabel.Text = "vs_enemy_" & i.ToString & ".ini ファイルがありません。"
                 Exit Sub
             End If
@@ -561,16 +561,16 @@ Public Class EnemyEdit
                 Exit Sub
             End If
             '進化先に設定がすでに在る場合、上書き確認
-            If IO.File.Exists(sFpass & "\vs_enemy_" & eidx.ToString & ".ini") Then
+            If IO.File.Exists(sFpath & "\vs_enemy_" & eidx.ToString & ".ini") Then
                 If MsgBox("進化先データがすでに存在します。上書きしてもよいですか？", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
                     MsgBox("中止します。")
                     Exit Sub
                 End If
                 ' File.Copy without the overwrite flag throws when the target exists. The target
                 ' is deleted only after the user agrees to overwrite.
-                IO.File.Delete(sFpass & "\vs_enemy_" & eidx.ToString & ".ini")
+                IO.File.Delete(sFpath & "\vs_enemy_" & eidx.ToString & ".ini")
             End If
-            IO.File.Copy(sFpass & "\vs_enemy_" & hidx.ToString & ".ini", sFpass & "\vs_enemy_" & eidx.ToString & ".ini")
+            IO.File.Copy(sFpath & "\vs_enemy_" & hidx.ToString & ".ini", sFpath & "\vs_enemy_" & eidx.ToString & ".ini")
             MsgBox("コピーしました。")
         ElseIf hidx < 17 Then
             '原種ホムならば、追加で亜種のどれにコピーするかタイプ確認。
@@ -587,14 +587,14 @@ Public Class EnemyEdit
                 Exit Sub
             End If
             '進化先に設定がすでに在る場合、上書き確認
-            If IO.File.Exists(sFpass & "\vs_enemy_" & eidx.ToString & ".ini") Then
+            If IO.File.Exists(sFpath & "\vs_enemy_" & eidx.ToString & ".ini") Then
                 If MsgBox("進化先データがすでに存在します。上書きしてもよいですか？", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
                     MsgBox("中止します。")
                     Exit Sub
                 End If
-                IO.File.Delete(sFpass & "\vs_enemy_" & eidx.ToString & ".ini")
+                IO.File.Delete(sFpath & "\vs_enemy_" & eidx.ToString & ".ini")
             End If
-            IO.File.Copy(sFpass & "\vs_enemy_" & hidx.ToString & ".ini", sFpass & "\vs_enemy_" & eidx.ToString & ".ini")
+            IO.File.Copy(sFpath & "\vs_enemy_" & hidx.ToString & ".ini", sFpath & "\vs_enemy_" & eidx.ToString & ".ini")
             MsgBox("コピーしました。")
         Else
             Exit Sub

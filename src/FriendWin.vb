@@ -3,11 +3,11 @@
 ''' </summary>
 Public Class FriendWin
     Private cFld As cFriend
-    Private sFpass As String
+    Private sFpath As String
     Private chat As chatdata
 
     Public Sub SetPath(ByRef ps As String)
-        sFpass = ps
+        sFpath = ps
     End Sub
 
     Public Sub SetFriend(ByRef dt As cFriend)
@@ -59,7 +59,7 @@ Public Class FriendWin
             ' Mono's grid drops the last row added to the bound table while the new-row line is on.
             dg1.AllowUserToAddRows = False
             cFld.Clear()
-            If cFld.LoadIni(sFpass & "friend.ini") = True Then
+            If cFld.LoadIni(sFpath & "friend.ini") = True Then
                 Cover.Visible = False
             End If
         Catch ex As Exception
@@ -74,7 +74,7 @@ Public Class FriendWin
 
     Private Sub SaveFriend()
         Try
-            cFld.SaveIni(sFpass & "friend.ini")
+            cFld.SaveIni(sFpath & "friend.ini")
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub

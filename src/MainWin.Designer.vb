@@ -55,7 +55,7 @@ Partial Class MainWin
         Me.Label13 = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.TabPage5 = New System.Windows.Forms.TabPage()
-        Me.Histry = New System.Windows.Forms.TextBox()
+        Me.History = New System.Windows.Forms.TextBox()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.TabPage6 = New System.Windows.Forms.TabPage()
         Me.Button6 = New System.Windows.Forms.Button()
@@ -416,7 +416,7 @@ Partial Class MainWin
         '
         'TabPage5
         '
-        Me.TabPage5.Controls.Add(Me.Histry)
+        Me.TabPage5.Controls.Add(Me.History)
         Me.TabPage5.Controls.Add(Me.Button4)
         Me.TabPage5.Location = New System.Drawing.Point(4, 4)
         Me.TabPage5.Name = "TabPage5"
@@ -426,14 +426,14 @@ Partial Class MainWin
         Me.TabPage5.Text = "詳細設定"
         Me.TabPage5.UseVisualStyleBackColor = True
         '
-        'Histry
+        'History
         '
-        Me.Histry.Location = New System.Drawing.Point(161, 9)
-        Me.Histry.Multiline = True
-        Me.Histry.Name = "Histry"
-        Me.Histry.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.Histry.Size = New System.Drawing.Size(169, 68)
-        Me.Histry.TabIndex = 10
+        Me.History.Location = New System.Drawing.Point(161, 9)
+        Me.History.Multiline = True
+        Me.History.Name = "History"
+        Me.History.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.History.Size = New System.Drawing.Size(169, 68)
+        Me.History.TabIndex = 10
         '
         'Button4
         '
@@ -650,6 +650,6 @@ Partial Class MainWin
     Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents Histry As System.Windows.Forms.TextBox
+    Friend WithEvents History As System.Windows.Forms.TextBox
 
 End Class

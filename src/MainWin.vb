@@ -17,7 +17,7 @@ Public Class MainWin
     Public AImode As Integer
 
     Private DebugMode As Boolean
-    Private sFpass As String
+    Private sFpath As String
     Private ShowMode As Boolean
     Private dtLastTime As DateTime
     Private sState As String
@@ -27,7 +27,7 @@ Public Class MainWin
     Private lItems As New List(Of cItem)
     Private wItems As New List(Of cItem)
 
-    Private eHistry As New List(Of String)
+    Private eHistory As New List(Of String)
 
     Private wAiOpt As New OptEdit
     Private wAiEasyOpt As New SettingWin
@@ -36,7 +36,7 @@ Public Class MainWin
     Private wCom As New ComEdit
     Private wFriend As New FriendWin
 
-    Dim iNextfeed As DateTime
+    Dim dtNextfeed As DateTime
     Dim iOptVer As Integer
     Dim data_state(2, 5) As String
 
@@ -45,42 +45,42 @@ Public Class MainWin
     End Function
     Public Sub UpdateTargetinifile(ByVal f As String)
         ' 更新ターゲットファイル（f）が存在していない場合
-        If Not File.Exists(sFpass & f) Then
+        If Not File.Exists(sFpath & f) Then
             ' 新規ファイルとしてマスターから複製
-            File.Copy(sFpass & "master\" & f, sFpass & f)
+            File.Copy(sFpath & "master\" & f, sFpath & f)
             Exit Sub
         End If
         ' 更新ターゲットファイル（f）を一旦リネーム
-        File.Move(sFpass & f, sFpass & f & "_")
+        File.Move(sFpath & f, sFpath & f & "_")
         ' 更新ターゲットファイル（f）を新規ファイルとしてマスターから複製
-        File.Copy(sFpass & "master\" & f, sFpass & f)
+        File.Copy(sFpath & "master\" & f, sFpath & f)
         ' AIOpt is reused as scratch space here, so after this call it holds the merged contents
         ' of f, not ai_option.ini. The load order matters: the renamed main options load first,
         ' then the master copy of f, then the old copy of f. Each later load overwrites the
         ' earlier values, so the user's old values win over the master's.
         AIOpt.Clear()
-        AIOpt.LoadOpt(sFpass & "ai_option.ini_")
+        AIOpt.LoadOpt(sFpath & "ai_option.ini_")
         ' マスターから複製した新ファイル（f）のデータをオプションデータに上書き
-        AIOpt.LoadOpt(sFpass & f)
+        AIOpt.LoadOpt(sFpath & f)
         ' 直前のfファイルが一旦リネームされているので、その内容を上書き（若い臨時data）
-        AIOpt.LoadOpt(sFpass & f & "_")
+        AIOpt.LoadOpt(sFpath & f & "_")
         ' 新しいファイルに書き込み
-        AIOpt.SaveOpt(sFpass & f)
+        AIOpt.SaveOpt(sFpath & f)
         ' 旧ファイルは削除
-        File.Delete(sFpass & f & "_")
+        File.Delete(sFpath & f & "_")
     End Sub
     Private Sub UpdateAIiniFiles(ByVal newver As String)
         Dim f As String
         ' マスタファイルの内容をいったんrenameして取り込み開始
-        File.Move(sFpass & "ai_option.ini", sFpass & "ai_option.ini_")
-        File.Copy(sFpass & "master\" & "ai_option.ini", sFpass & "ai_option.ini")
+        File.Move(sFpath & "ai_option.ini", sFpath & "ai_option.ini_")
+        File.Copy(sFpath & "master\" & "ai_option.ini", sFpath & "ai_option.ini")
         ' ai_option.iniのみ優先してロード
         AIOpt.Clear()
-        AIOpt.LoadOpt(sFpass & "ai_option.ini")
-        AIOpt.LoadOpt(sFpass & "ai_option.ini_")
+        AIOpt.LoadOpt(sFpath & "ai_option.ini")
+        AIOpt.LoadOpt(sFpath & "ai_option.ini_")
         '新しいefun,vfunバージョンを記録
         AIOpt.SetRow("VER_INIT", newver, "")
-        AIOpt.SaveOpt(sFpass & "ai_option.ini")
+        AIOpt.SaveOpt(sFpath & "ai_option.ini")
         'スキルid番号のファイルをアップデート
         '1-16
         For i As Integer = 1 To 16
@@ -99,7 +99,7 @@ Public Class MainWin
         f = "ai_tmpdata.ini"
         UpdateTargetinifile(f)
         'マスタファイル削除
-        File.Delete(sFpass & "ai_option.ini_")
+        File.Delete(sFpath & "ai_option.ini_")
     End Sub
     Private Sub UpdateGWiniFiles()
         '現在のディスプレイサイズを取得
@@ -118,8 +118,8 @@ Public Class MainWin
         End If
         '各種初期化
         MeOpt.SetRow("VER_INIT", iOptVer.ToString, "# AlviVel iniデータ" + vbCrLf)
-        MeOpt.SetNewRow("AI_PATH", sFpass, "")
-        MeOpt.SetNewRow("MSG_PATH", sFpass & "..\", "")
+        MeOpt.SetNewRow("AI_PATH", sFpath, "")
+        MeOpt.SetNewRow("MSG_PATH", sFpath & "..\", "")
         '動的ステータスウィンドウ位置設定
         MeOpt.SetNewRow("AW_X", "0", "")
         MeOpt.SetNewRow("AW_Y", "0", "")
@@ -128,7 +128,7 @@ Public Class MainWin
         'その他ウィンドウの位置を置き換え
         MeOpt.SetNewRow("GW_WIN", "0", "")
         ' This puts the window near the bottom right. For example, 1920 x 1080 gives 1760, 1030.
-        ' ChechWinPos later pulls it into the working area.
+        ' CheckWinPos later pulls it into the working area.
         MeOpt.SetNewRow("GW_X", (intMyDisp_Width - 160).ToString, "")
         MeOpt.SetNewRow("GW_Y", (intMyDisp_Height - 50).ToString, "")
         MeOpt.SetNewRow("GW_MODE", "FALSE", "")
@@ -202,12 +202,11 @@ Public Class MainWin
         MeOpt.SetRow("GW_X", Me.Location.X.ToString, "")
         MeOpt.SetRow("GW_Y", Me.Location.Y.ToString, "")
         MeOpt.SetRow("GW_MODE", ShowMode.ToString, "")
-        MeOpt.SaveNewOpt(sFpass & "AlviVel.ini")
+        MeOpt.SaveNewOpt(sFpath & "AlviVel.ini")
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim oldver As Integer
-        Dim tev As New System.EventArgs
 
         ' Raising this forces UpdateGWiniFiles on the next start for any AlviVel.ini with a
         ' lower VER_INIT.
@@ -226,19 +225,19 @@ Public Class MainWin
         '起動させたいデバッグは コマンドラインからのショートカットを作る
         Dim ver As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
         Label11.Text = "Ver." & ver.ProductVersion & vbCrLf & ver.LegalCopyright
-        ' Any argument, not only "debug", switches sFpass to the fixed folder below and shows the
+        ' Any argument, not only "debug", switches sFpath to the fixed folder below and shows the
         ' test controls. DebugMode is true only for "debug".
         If My.Application.CommandLineArgs.Count > 0 Then
             DebugMode = (My.Application.CommandLineArgs.Item(0) = "debug")
-            sFpass = "D:\Gravity\Ragnarok\AItest\USER_AI\"
+            sFpath = "D:\Gravity\Ragnarok\AItest\USER_AI\"
             MessageBox.Show("Debug")
             Btest.Visible = True
             debugbox.Visible = True
         Else
             DebugMode = False
-            ' sFpass is the current directory with a trailing "\", so every path below resolves
+            ' sFpath is the current directory with a trailing "\", so every path below resolves
             ' against where the program was started.
-            sFpass = System.IO.Directory.GetCurrentDirectory + "\"
+            sFpath = System.IO.Directory.GetCurrentDirectory + "\"
         End If
 
         sState = ""
@@ -249,28 +248,28 @@ Public Class MainWin
         data_state(0, 3) = "Mode_Learn"
         data_state(1, 3) = "学習モード"
         'ファイルの存在チェック
-        If Not File.Exists(sFpass & "chat.lua") Then
+        If Not File.Exists(sFpath & "chat.lua") Then
             MsgBox("本プログラムは Obmera AIフォルダにおいてください。")
             End
         End If
-        If Not File.Exists(sFpass & "..\message.txt") Then
-            ' This path is relative to the current directory. It matches sFpass & "..\" only when
-            ' sFpass came from the current directory. Code page 932 is Shift-JIS.
+        If Not File.Exists(sFpath & "..\message.txt") Then
+            ' This path is relative to the current directory. It matches sFpath & "..\" only when
+            ' sFpath came from the current directory. Code page 932 is Shift-JIS.
             Dim objSWriter As New StreamWriter("..\message.txt", False, System.Text.Encoding.GetEncoding(932))
             objSWriter.Write("Mode_Normal")
             objSWriter.Close()
         End If
-        If Not File.Exists(sFpass & "mer_option.ini") Then
-            File.Copy(sFpass & "master\mer_option.ini", sFpass & "mer_option.ini")
+        If Not File.Exists(sFpath & "mer_option.ini") Then
+            File.Copy(sFpath & "master\mer_option.ini", sFpath & "mer_option.ini")
         End If
         'iniファイルの更新確認（通常のver=0,master=1としてアップデータを実行)----------------------------
         Try
-            If File.Exists(sFpass & "ai_option.ini") Then
+            If File.Exists(sFpath & "ai_option.ini") Then
                 '起動中フォルダに ai_option.iniが存在する
-                AIOpt.LoadOpt(sFpass & "master\ai_option.ini")
+                AIOpt.LoadOpt(sFpath & "master\ai_option.ini")
                 oldver = AIOpt.GetInt("VER_INIT")
                 AIOpt.Clear()
-                AIOpt.LoadOpt(sFpass & "ai_option.ini")
+                AIOpt.LoadOpt(sFpath & "ai_option.ini")
                 ' The update runs only when the user's version is strictly lower than the
                 ' master's. The master's version is passed on as the new VER_INIT.
                 If AIOpt.GetInt("VER_INIT") < oldver Then
@@ -279,7 +278,7 @@ Public Class MainWin
                 End If
             Else
                 'ai_option.iniが存在しないので
-                File.Copy(sFpass & "master\" & "ai_option.ini", sFpass & "ai_option.ini")
+                File.Copy(sFpath & "master\" & "ai_option.ini", sFpath & "ai_option.ini")
                 'スキルid番号のファイルコピー
                 '1-16
                 For i As Integer = 1 To 16
@@ -301,21 +300,21 @@ Public Class MainWin
         Try
             ' When LoadOpt reports False, defaults are built and saved before the version check
             ' below.
-            If Not MeOpt.LoadOpt(sFpass & "AlviVel.ini") Then
+            If Not MeOpt.LoadOpt(sFpath & "AlviVel.ini") Then
                 '初期設定ファイル作成 or 更新
                 UpdateGWiniFiles()
-                MeOpt.SaveNewOpt(sFpass & "AlviVel.ini")
+                MeOpt.SaveNewOpt(sFpath & "AlviVel.ini")
             End If
             If MeOpt.GetInt("VER_INIT") < iOptVer Then
                 '初期設定ファイル作成 or 更新
                 UpdateGWiniFiles()
 
-                MeOpt.SaveNewOpt(sFpass & "AlviVel.ini")
+                MeOpt.SaveNewOpt(sFpath & "AlviVel.ini")
             End If
             ' AI_PATH is overwritten on every start, so the SetPath calls below use this run's
             ' folder.
-            MeOpt.SetRow("AI_PATH", sFpass, "")
-            cFMan.setPath(sFpass)
+            MeOpt.SetRow("AI_PATH", sFpath, "")
+            cFMan.setPath(sFpath)
         Catch
             MsgBox("予期せぬエラーが発生しました。終了します。(102)")
             End
@@ -323,15 +322,15 @@ Public Class MainWin
         Try
             '魔物名ロード
             Enemy.Clear()
-            If Not File.Exists(sFpass & "lib\mobname.lua") Then
-                File.Copy(sFpass & "master\mobname.lua", sFpass & "lib\mobname.lua")
-                Enemy.LoadMobname(sFpass & "lib\mobname.lua", 0)
+            If Not File.Exists(sFpath & "lib\mobname.lua") Then
+                File.Copy(sFpath & "master\mobname.lua", sFpath & "lib\mobname.lua")
+                Enemy.LoadMobname(sFpath & "lib\mobname.lua", 0)
             Else
-                Enemy.LoadMobname(sFpass & "lib\mobname.lua", 0)
+                Enemy.LoadMobname(sFpath & "lib\mobname.lua", 0)
                 ' The user's list loads first. The file is rewritten only when loading the master
                 ' returns True.
-                If Enemy.LoadMobname(sFpass & "master\mobname.lua", 1) Then
-                    Enemy.SaveMobname(sFpass & "lib\mobname.lua")
+                If Enemy.LoadMobname(sFpath & "master\mobname.lua", 1) Then
+                    Enemy.SaveMobname(sFpath & "lib\mobname.lua")
                 End If
             End If
         Catch
@@ -341,9 +340,9 @@ Public Class MainWin
 
         Try
             'チャットファイルの読み込み
-            chat.setWorkPath(sFpass)
+            chat.setWorkPath(sFpath)
             chat.Load()
-            MerOpt.LoadOpt(sFpass & "mer_option.ini")
+            MerOpt.LoadOpt(sFpath & "mer_option.ini")
         Catch
             MsgBox("予期せぬエラーが発生しました。終了します。(104)")
             End
@@ -365,7 +364,7 @@ Public Class MainWin
         ' This must run after ShowMode is set to False and after the GW_WIN layout above, because
         ' Button2_Click toggles from the current state.
         If MeOpt.GetString("GW_MODE") = "True" Then
-            Button2_Click(Button1, tev)
+            Button2_Click(Button2, EventArgs.Empty)
         End If
         'サブゥインドゥ オプションデータまで設定
         wAiEasyOpt.SetOpt(MeOpt)
@@ -386,15 +385,15 @@ Public Class MainWin
         wFriend.SetChat(chat)
 
         'ComListをロード
-        ComList.LoadOpt(sFpass & "\master\cmdlist.txt")
+        ComList.LoadOpt(sFpath & "\master\cmdlist.txt")
         'cmdtable.txtチェック
-        If Not File.Exists(sFpass & "cmdtable.txt") Then
-            File.Copy(sFpass & "master\cmdtable.txt", sFpass & "cmdtable.txt")
+        If Not File.Exists(sFpath & "cmdtable.txt") Then
+            File.Copy(sFpath & "master\cmdtable.txt", sFpath & "cmdtable.txt")
         End If
 
         'initMenu.luaチェック
-        If Not File.Exists(sFpass & "initMenu.lua") Then
-            File.Copy(sFpass & "master\initMenu.lua", sFpass & "initMenu.lua")
+        If Not File.Exists(sFpath & "initMenu.lua") Then
+            File.Copy(sFpath & "master\initMenu.lua", sFpath & "initMenu.lua")
         End If
 
         '傭兵番号をセレクト
@@ -433,10 +432,10 @@ Public Class MainWin
 
         ' A time 10 years ahead means "timer off". Interval_Tick shows 停止中 whenever more than 2
         ' hours remain.
-        iNextfeed = DateTime.Now.AddYears(10)
+        dtNextfeed = DateTime.Now.AddYears(10)
         showtime.Text = "0"
         'ディスプレイサイズを確認し、（デフォルト値が）画面内に表示されていない座標を変更
-        ChechWinPos()
+        CheckWinPos()
         'メインウィンドウ位置設定
         Me.Location = New Point(MeOpt.GetInt("GW_X"), MeOpt.GetInt("GW_Y"))
 
@@ -452,7 +451,7 @@ Public Class MainWin
     ''' area. For example, a width of 1920 and wCom at 542 allow GWC_X up to 1378. The file is saved
     ''' only when something changed.
     ''' </summary>
-    Private Sub ChechWinPos()
+    Private Sub CheckWinPos()
         'ワークエリア（タスクバーを除く表示領域）の取得
         Dim DspHeight As Integer = Screen.GetWorkingArea(Me).Height
         Dim DspWidth As Integer = Screen.GetWorkingArea(Me).Width
@@ -504,7 +503,7 @@ Public Class MainWin
             End If
         Next
         If newpos Then
-            MeOpt.SaveOpt(sFpass & "AlviVel.ini")
+            MeOpt.SaveOpt(sFpath & "AlviVel.ini")
         End If
     End Sub
 
@@ -517,23 +516,23 @@ Public Class MainWin
         End If
         opTime = File.GetLastWriteTime(MeOpt.GetString("MSG_PATH") & "message.txt")
         ' Any change in the write time re-parses, not only a newer one. dtLastTime starts at its
-        ' default, so the first tick always parses. PurseMessage resets it when it could not open
+        ' default, so the first tick always parses. ParseMessage resets it when it could not open
         ' the file, so the next tick tries again.
         If opTime.Subtract(dtLastTime).TotalMilliseconds <> 0 Then
             dtLastTime = opTime
-            PurseMessage()
+            ParseMessage()
         End If
 
         UpdateMessage()
 
-        If iNextfeed.Subtract(DateTime.Now).TotalHours < 2 Then
-            showtime.Text = iNextfeed.Subtract(DateTime.Now).Seconds.ToString
-            showtime.Text = String.Format("あと {0,2:00} 分 {1,2:00} 秒", iNextfeed.Subtract(DateTime.Now).Minutes, iNextfeed.Subtract(DateTime.Now).Seconds)
+        If dtNextfeed.Subtract(DateTime.Now).TotalHours < 2 Then
+            showtime.Text = dtNextfeed.Subtract(DateTime.Now).Seconds.ToString
+            showtime.Text = String.Format("あと {0,2:00} 分 {1,2:00} 秒", dtNextfeed.Subtract(DateTime.Now).Minutes, dtNextfeed.Subtract(DateTime.Now).Seconds)
             ' The time is pushed 10 years ahead so the popup fires once. closeFeedwin rearms it.
-            If iNextfeed.Subtract(DateTime.Now).TotalSeconds <= 0 Then
+            If dtNextfeed.Subtract(DateTime.Now).TotalSeconds <= 0 Then
                 'ポップアップ表示
                 showFeedwin()
-                iNextfeed = DateTime.Now.AddYears(10)
+                dtNextfeed = DateTime.Now.AddYears(10)
             End If
         Else
             showtime.Text = "停止中"
@@ -547,7 +546,7 @@ Public Class MainWin
 
     End Sub
 
-    Private Sub PurseMessage()
+    Private Sub ParseMessage()
         Dim oArea As String
         Dim fReader As StreamReader
         Dim oItem As cItem
@@ -630,19 +629,19 @@ Public Class MainWin
                         Tname.Text = Enemy.GetMobname(item(2))
                         ' GetMobname returning "0" means no name, so that target is not recorded.
                         If Tname.Text <> "0" Then
-                            If eHistry.Count = 0 Then
+                            If eHistory.Count = 0 Then
                                 HID = ""
                             Else
-                                HID = eHistry.Item(eHistry.Count - 1)
+                                HID = eHistory.Item(eHistory.Count - 1)
                             End If
                             If HID <> Tname.Text Then
-                                eHistry.Add(Tname.Text)
+                                eHistory.Add(Tname.Text)
                                 ' Only the last 10 distinct consecutive targets are kept.
-                                If eHistry.Count > 10 Then
-                                    eHistry.RemoveAt(0)
+                                If eHistory.Count > 10 Then
+                                    eHistory.RemoveAt(0)
                                 End If
                                 'テキストボックスに歴史を入力
-                                Histry.Text = String.Join(vbCrLf, eHistry.ToArray())
+                                History.Text = String.Join(vbCrLf, eHistory.ToArray())
                             End If
 
                         End If
@@ -720,7 +719,7 @@ Public Class MainWin
         If wAiEasyOpt.Left <> MeOpt.GetInt("GWS_X") Or wAiEasyOpt.Top <> MeOpt.GetInt("GWS_Y") Then
             MeOpt.SetRow("GWS_Y", wAiEasyOpt.Top.ToString, "")
             MeOpt.SetRow("GWS_X", wAiEasyOpt.Left.ToString, "")
-            MeOpt.SaveOpt(sFpass & "AlviVel.ini")
+            MeOpt.SaveOpt(sFpath & "AlviVel.ini")
         End If
 
     End Sub
@@ -766,7 +765,7 @@ Public Class MainWin
         If wEnemyEdit.Left <> MeOpt.GetInt("GWE_X") Or wEnemyEdit.Top <> MeOpt.GetInt("GWE_Y") Then
             MeOpt.SetRow("GWE_Y", wEnemyEdit.Top.ToString, "")
             MeOpt.SetRow("GWE_X", wEnemyEdit.Left.ToString, "")
-            MeOpt.SaveOpt(sFpass & "AlviVel.ini")
+            MeOpt.SaveOpt(sFpath & "AlviVel.ini")
         End If
 
     End Sub
@@ -775,7 +774,7 @@ Public Class MainWin
         ' This schedules the automatic restore 10 seconds ahead so it can be tested from the debug
         ' controls.
         MeOpt.SetRow("AUTO_RESTORE", DateTime.Now.AddSeconds(10).Ticks.ToString, "")
-        MeOpt.SaveOpt(sFpass & "AlviVel.ini")
+        MeOpt.SaveOpt(sFpath & "AlviVel.ini")
     End Sub
 
 
@@ -789,7 +788,7 @@ Public Class MainWin
         If wFriend.Left <> MeOpt.GetInt("GWF_X") Or wFriend.Top <> MeOpt.GetInt("GWF_Y") Then
             MeOpt.SetRow("GWF_Y", wFriend.Top.ToString, "")
             MeOpt.SetRow("GWF_X", wFriend.Left.ToString, "")
-            MeOpt.SaveOpt(sFpass & "AlviVel.ini")
+            MeOpt.SaveOpt(sFpath & "AlviVel.ini")
         End If
 
     End Sub
@@ -798,13 +797,13 @@ Public Class MainWin
         ' A disabled CheckBox2 means the feed timer is running, so closing the popup rearms it for
         ' 10 minutes. A disabled CheckBox1 means position setup, so the popup's geometry is saved.
         If Not CheckBox2.Enabled Then
-            iNextfeed = DateTime.Now.AddMinutes(10)
+            dtNextfeed = DateTime.Now.AddMinutes(10)
         ElseIf Not CheckBox1.Enabled Then
             MeOpt.SetRow("AW_X", wAlert.Left.ToString, "")
             MeOpt.SetRow("AW_Y", wAlert.Top.ToString, "")
             MeOpt.SetRow("AW_W", wAlert.Width.ToString, "")
             MeOpt.SetRow("AW_H", wAlert.Height.ToString, "")
-            MeOpt.SaveOpt(sFpass & "AlviVel.ini")
+            MeOpt.SaveOpt(sFpath & "AlviVel.ini")
             CheckBox2.Text = "位置設定"
             CheckBox1.Enabled = True
         End If
@@ -822,14 +821,14 @@ Public Class MainWin
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked Then
             '機能を有効に
-            iNextfeed = DateTime.Now.AddMinutes(10)
+            dtNextfeed = DateTime.Now.AddMinutes(10)
             CheckBox2.Enabled = False
             CheckBox1.Text = "動作中"
         Else
             closeFeedwin()
             CheckBox2.Enabled = True
             CheckBox1.Text = "動作開始"
-            iNextfeed = DateTime.Now.AddYears(10)
+            dtNextfeed = DateTime.Now.AddYears(10)
         End If
     End Sub
 
@@ -863,12 +862,12 @@ Public Class MainWin
         If s <> "" Then
             chat.ChatCommand(s)
         End If
-        ' The tab control stays disabled until PurseMessage or chat.CheckChatstate in
+        ' The tab control stays disabled until ParseMessage or chat.CheckChatstate in
         ' Interval_Tick enables it again.
         TabControl1.Enabled = False
     End Sub
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         wCom.Top = MeOpt.GetInt("GWC_Y")
         wCom.Left = MeOpt.GetInt("GWC_X")
@@ -911,7 +910,7 @@ Public Class MainWin
             Case Else
                 MerOpt.SetRow("M_TYPE", "0", "")
         End Select
-        MerOpt.SaveOpt(sFpass & "mer_option.ini")
+        MerOpt.SaveOpt(sFpath & "mer_option.ini")
     End Sub
 
     Private Sub AutoRestore()
@@ -933,7 +932,7 @@ Public Class MainWin
             Interval.Enabled = False
             FileManager.restoreFiles(0)
             MeOpt.SetRow("AUTO_RESTORE", "0", "")
-            MeOpt.SaveOpt(sFpass & "AlviVel.ini")
+            MeOpt.SaveOpt(sFpath & "AlviVel.ini")
             Interval.Enabled = True
         End If
 
@@ -956,7 +955,7 @@ Public Class MainWin
             rtTicks = rtDate.Ticks.ToString
         End If
         MeOpt.SetRow("AUTO_RESTORE", rtTicks, "")
-        MeOpt.SaveOpt(sFpass & "AlviVel.ini")
+        MeOpt.SaveOpt(sFpath & "AlviVel.ini")
 
         Return rtDate
     End Function

@@ -56,7 +56,7 @@ Public Class JobTests
         Pump(500)
         Assert.Equal("Mode_Command" & vbCr & "hello" & vbCr & "CommandMain.", w.ShowArea.Text)
         Assert.Equal("ポリン", w.Tname.Text)
-        Assert.Equal("ポリン", w.Histry.Text)
+        Assert.Equal("ポリン", w.History.Text)
         Assert.Equal("対象を攻撃", w.Label1.Text)
         Assert.Equal(2, w.AImode)
         Drive(Sub() w.Button1.PerformClick(),
@@ -112,7 +112,7 @@ Public Class JobTests
         w.CheckBox1.Checked = True
         Pump(300)
         Assert.StartsWith("あと 09 分 5", w.showtime.Text)
-        GetType(MainWin).GetField("iNextfeed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(w, DateTime.Now)
+        GetType(MainWin).GetField("dtNextfeed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(w, DateTime.Now)
         Pump(400)
         Dim alert = Application.OpenForms.OfType(Of FAlertWin).Single()
         Assert.True(alert.Visible)

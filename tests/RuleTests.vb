@@ -45,7 +45,7 @@ Public Class RuleTests
             File.WriteAllText(Message, "Mode_Normal" & vbCrLf & "T_T_" & id)
             Pump(250)
         Next
-        Assert.Equal(String.Join(vbCrLf, "ファブル", "ポポリン", "ピッキ", "ルナティック", "ドロップス", "1101", "1102", "1103", "1104", "1105"), w.Histry.Text)
+        Assert.Equal(String.Join(vbCrLf, "ファブル", "ポポリン", "ピッキ", "ルナティック", "ドロップス", "1101", "1102", "1103", "1104", "1105"), w.History.Text)
     End Sub
 
     <Fact>
