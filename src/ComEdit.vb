@@ -1,5 +1,5 @@
 Public Class ComEdit
-    Dim opt As cCom
+    Dim comList As cCom
     Dim sFpath As String
     Dim MeOpt As cOpt
     Dim comTable As New cOpt
@@ -9,7 +9,7 @@ Public Class ComEdit
     End Sub
 
     Public Sub SetComList(ByRef dt As cCom)
-        Me.opt = dt
+        Me.comList = dt
     End Sub
 
     Public Sub SetMeOpt(ByRef ot As cOpt)
@@ -18,7 +18,7 @@ Public Class ComEdit
 
     Private Sub ComEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '一旦主設定を読みこむ
-        Me.dg1.DataSource = Me.opt
+        Me.dg1.DataSource = Me.comList
         '幅固定
         Me.dg1.AllowUserToResizeRows = False
         Me.dg1.AllowUserToResizeColumns = False
@@ -70,7 +70,7 @@ Public Class ComEdit
                 Dim ct() As Control = Me.Controls.Find(cn, True)
                 If (ct.Length > 0) Then
 
-                    ct(0).Text = opt.GetString(comTable.GetString(cn), "Name")
+                    ct(0).Text = comList.GetString(comTable.GetString(cn), "Name")
                 End If
             Next
         Next
@@ -121,7 +121,7 @@ Public Class ComEdit
         ' This searches names across IDs 1 to 499. If two IDs share a name, the last one found
         ' wins. If nothing matches, num stays 0 and the label is left unchanged.
         For i As Integer = 1 To 499 Step 1
-            If it = opt.GetString(i.ToString(), "Name") Then
+            If it = comList.GetString(i.ToString(), "Name") Then
                 num = i
             End If
 
@@ -144,8 +144,8 @@ Public Class ComEdit
         For i As Integer = 1 To 99 Step 1
             ' IDs are grouped in hundreds per category. For example, mode 2 lists IDs 201 to 299,
             ' and mode 0 (no category selected, index -1) lists 1 to 99.
-            If opt.GetString((mode * 100 + i).ToString(), "ID") <> "" Then
-                Me.ListBox1.Items.Add(opt.GetString((mode * 100 + i).ToString(), "Name"))
+            If comList.GetString((mode * 100 + i).ToString(), "ID") <> "" Then
+                Me.ListBox1.Items.Add(comList.GetString((mode * 100 + i).ToString(), "Name"))
             End If
         Next
     End Sub
@@ -185,8 +185,8 @@ Public Class ComEdit
                     strLua &= "CMD_TABLE[" & (it_y + 1).ToString() & "][" & j.ToString() & "] = { func = "
                     ' Method and Prm are inserted into the Lua source exactly as stored, without
                     ' quoting.
-                    strLua &= opt.GetString(comTable.GetString(cn), "Method") & " , param = "
-                    strLua &= opt.GetString(comTable.GetString(cn), "Prm") & " }" & vbCrLf
+                    strLua &= comList.GetString(comTable.GetString(cn), "Method") & " , param = "
+                    strLua &= comList.GetString(comTable.GetString(cn), "Prm") & " }" & vbCrLf
                 End If
             Next
             strLua &= vbCrLf
@@ -204,7 +204,7 @@ Public Class ComEdit
 
     Private Sub updateMeOpt()
         Dim i As Integer
-        Dim [to] As String
+        Dim comId As String
         Dim Flag As Boolean = False
         Dim s(5) As String
         s(0) = "NORMAL_"
@@ -222,9 +222,9 @@ Public Class ComEdit
                 i = 9
             End If
             For k As Integer = 1 To 9 Step 1
-                [to] = comTable.GetString("L" & i.ToString() & k.ToString())
+                comId = comTable.GetString("L" & i.ToString() & k.ToString())
                 msg = MeOpt.GetString("MSG_" & s(j) & k.ToString())
-                If ([to] = msg) Then
+                If (comId = msg) Then
                     Continue For
                 End If
                 MeOpt.SetRow("MSG_" & s(j) & k.ToString(), comTable.GetString("L" & i.ToString() & k.ToString()), "")

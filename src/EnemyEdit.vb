@@ -6,7 +6,7 @@ Public Class EnemyEdit
     ''' The caller hands in the enemy table, chat link, path and companion id through the Set
     ''' methods before the form loads.
     ''' </summary>
-    Private opt As cEnemy
+    Private enemyTable As cEnemy
     Private chat As chatdata
     ''' <summary>
     ''' Holds a companion type number, 1 to 16 or 48 to 52, which EnemyEdit_Load maps to a combo
@@ -28,7 +28,7 @@ Public Class EnemyEdit
     End Sub
 
     Public Sub SetEnemyTable(ByRef dt As cEnemy)
-        opt = dt
+        enemyTable = dt
     End Sub
 
     Public Sub SetChat(ByRef dt As chatdata)
@@ -37,7 +37,7 @@ Public Class EnemyEdit
 
     Private Sub EnemyEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '↓setup table 一旦、ホムTBと同じでF。
-        dg2.DataSource = opt
+        dg2.DataSource = enemyTable
         BSave.Enabled = False
         ' Until a table loads, the Cover label sits over the grid at the same size and shows the
         ' instruction text.
@@ -133,7 +133,7 @@ Public Class EnemyEdit
             ' The name list is written before the per-type settings, and the chat command is sent
             ' only after both saves succeed. Any exception skips the rest and is shown to the
             ' user.
-            opt.SaveMobname(sFpath & "lib\mobname.lua")
+            enemyTable.SaveMobname(sFpath & "lib\mobname.lua")
 
             ' Combo index to file number: indexes 0 to 15 become 1 to 16, and indexes 16 to 20
             ' become 48 to 52 (for example, index 16 gives 17 + 31 = 48). This must stay the
@@ -144,7 +144,7 @@ Public Class EnemyEdit
             End If
             sSave = sFpath & "\vs_enemy_" & iH.ToString & ".ini"
 
-            opt.SaveOpt(sSave)
+            enemyTable.SaveOpt(sSave)
             chat.ChatCommand("AlviVel : ！設定")
 
         Catch ex As Exception
@@ -161,8 +161,8 @@ Public Class EnemyEdit
             ' read before the per-type settings. The grid's new-row line is off while the bound
             ' table fills: Mono's grid drops the last added row otherwise.
             dg2.AllowUserToAddRows = False
-            opt.Clear()
-            opt.LoadMobname(sFpath & "lib\mobname.lua", 0)
+            enemyTable.Clear()
+            enemyTable.LoadMobname(sFpath & "lib\mobname.lua", 0)
             ' Same index to file number mapping as BSave_Click: index 3 loads vs_enemy_4.ini, and
             ' index 18 loads vs_enemy_50.ini.
             i = ComboBox2.SelectedIndex + 1
@@ -171,7 +171,7 @@ Public Class EnemyEdit
             End If
             ' If the file is missing, the method exits before Save is enabled and the Cover is
             ' hidden, so a missing file cannot be overwritten from an empty table.
-            If opt.LoadOpt(sFpath & "\vs_enemy_" & i.ToString & ".ini") = False Then
+            If enemyTable.LoadOpt(sFpath & "\vs_enemy_" & i.ToString & ".ini") = False Then
                 StatusLabel.Text = "vs_enemy_" & i.ToString & ".ini ファイルがありません。"
                 Exit Sub
             End If
@@ -487,7 +487,7 @@ Public Class EnemyEdit
         End If
     End Sub
 
-    Private Sub dgv_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg2.KeyDown
+    Private Sub dg2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dg2.KeyDown
 
         ' The grid handles only F3, so Enter keeps its usual grid behaviour.
         If e.Shift And e.KeyCode = Keys.F3 Then

@@ -2,7 +2,7 @@
 ''' Edits the friend list in friend.ini. Saving asks the chat component to reload its settings.
 ''' </summary>
 Public Class FriendWin
-    Private cFld As cFriend
+    Private friendList As cFriend
     Private sFpath As String
     Private chat As chatdata
 
@@ -11,7 +11,7 @@ Public Class FriendWin
     End Sub
 
     Public Sub SetFriend(ByRef dt As cFriend)
-        cFld = dt
+        friendList = dt
     End Sub
 
     Public Sub SetChat(ByRef obj As chatdata)
@@ -20,15 +20,15 @@ Public Class FriendWin
 
     ''' <summary>
     ''' The Cover label is laid over the grid to show that there are no friends registered. The
-    ''' columns ID, NAME, LOCK and AUTO must exist in cFld, or the column lookups fail.
+    ''' columns ID, NAME, LOCK and AUTO must exist in friendList, or the column lookups fail.
     ''' </summary>
     Private Sub FriendWin_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Cover.Width = 450
         Cover.Height = 310
         Cover.Location = New Point(10, 12)
-        cover.Text = "友達登録がありません。"
+        Cover.Text = "友達登録がありません。"
         Cover.Visible = True
-        dg1.DataSource = cFld
+        dg1.DataSource = friendList
 
         'ID
         dg1.Columns("ID").Width = 100
@@ -58,8 +58,8 @@ Public Class FriendWin
         Try
             ' Mono's grid drops the last row added to the bound table while the new-row line is on.
             dg1.AllowUserToAddRows = False
-            cFld.Clear()
-            If cFld.LoadIni(sFpath & "friend.ini") = True Then
+            friendList.Clear()
+            If friendList.LoadIni(sFpath & "friend.ini") = True Then
                 Cover.Visible = False
             End If
         Catch ex As Exception
@@ -74,7 +74,7 @@ Public Class FriendWin
 
     Private Sub SaveFriend()
         Try
-            cFld.SaveIni(sFpath & "friend.ini")
+            friendList.SaveIni(sFpath & "friend.ini")
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
@@ -89,7 +89,7 @@ Public Class FriendWin
     ''' <summary>
     ''' Load runs before Shown, so the grid columns are already set up when the data arrives.
     ''' </summary>
-    Private Sub FriendWin_show(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub FriendWin_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         LoadFriend()
     End Sub
 
@@ -110,10 +110,10 @@ Public Class FriendWin
 
 
     Private Sub dg1_CellEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellEnter
-        Dim f1, f2 As System.Drawing.Font
+        Dim baseFont, boldFont As System.Drawing.Font
 
-        f1 = RichTextBox1.SelectionFont
-        f2 = New System.Drawing.Font(f1.FontFamily, f1.Size, f1.Style Or FontStyle.Bold)
+        baseFont = RichTextBox1.SelectionFont
+        boldFont = New System.Drawing.Font(baseFont.FontFamily, baseFont.Size, baseFont.Style Or FontStyle.Bold)
 
         RichTextBox1.Clear()
 
@@ -140,10 +140,10 @@ Public Class FriendWin
                 RichTextBox1.Text = dg1.Columns(e.ColumnIndex).HeaderText
                 RichTextBox1.SelectionStart = 0
                 RichTextBox1.SelectionLength = 2
-                RichTextBox1.SelectionFont = f2
+                RichTextBox1.SelectionFont = boldFont
         End Select
 
-        RichTextBox1.SelectionFont = f2
+        RichTextBox1.SelectionFont = boldFont
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
@@ -163,6 +163,6 @@ Public Class FriendWin
         End If
 
         ' 削除処理
-        cFld.DelRow(tgt)
+        friendList.DelRow(tgt)
     End Sub
 End Class

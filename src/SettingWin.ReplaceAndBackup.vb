@@ -163,7 +163,7 @@ Partial Public Class SettingWin
     ''' one only for string data. So GetData here holds a string, and the drop replaces the label
     ''' text outright.
     ''' </summary>
-    Private Sub LA01_DragDrop(ByVal sender As System.Windows.Forms.Label, ByVal e As System.Windows.Forms.DragEventArgs) Handles LabelA01.DragDrop, LabelA12.DragDrop, LabelA11.DragDrop, LabelA02.DragDrop, LabelA31.DragDrop, LabelA22.DragDrop, LabelA21.DragDrop, LabelA32.DragDrop, LabelA51.DragDrop, LabelA42.DragDrop, LabelA41.DragDrop, LabelA52.DragDrop, LabelA71.DragDrop, LabelA62.DragDrop, LabelA61.DragDrop, LabelA72.DragDrop
+    Private Sub LabelA_DragDrop(ByVal sender As System.Windows.Forms.Label, ByVal e As System.Windows.Forms.DragEventArgs) Handles LabelA01.DragDrop, LabelA12.DragDrop, LabelA11.DragDrop, LabelA02.DragDrop, LabelA31.DragDrop, LabelA22.DragDrop, LabelA21.DragDrop, LabelA32.DragDrop, LabelA51.DragDrop, LabelA42.DragDrop, LabelA41.DragDrop, LabelA52.DragDrop, LabelA71.DragDrop, LabelA62.DragDrop, LabelA61.DragDrop, LabelA72.DragDrop
         Dim str As String = e.Data.GetData(GetType(String)).ToString
         sender.Text = str
     End Sub
@@ -228,14 +228,14 @@ Partial Public Class SettingWin
         Dim datasets As String = sr.ReadToEnd()
         sr.Close()
 
-        Dim a1() As String = Split(datasets, vbCrLf)
+        Dim lines() As String = Split(datasets, vbCrLf)
         For Each ctl As Control In GBC01.Controls
             If ctl.AccessibilityObject.Role.ToString = "RadioButton" Then
-                Dim cnt As Integer = Int32.Parse(ctl.Tag) - 1
-                Dim a2() As String = Split(a1(cnt), ",")
-                backup_type(cnt) = Int32.Parse(a2(0))
-                backup_txt(cnt) = a2(1)
-                ctl.Text = backup_txt(cnt)
+                Dim slot As Integer = Int32.Parse(ctl.Tag) - 1
+                Dim fields() As String = Split(lines(slot), ",")
+                backup_type(slot) = Int32.Parse(fields(0))
+                backup_txt(slot) = fields(1)
+                ctl.Text = backup_txt(slot)
             End If
         Next
         Return rc
@@ -480,8 +480,8 @@ Public Class cCom
     Public Function LoadOpt(ByVal fname As String) As Boolean
         Dim rc As Boolean = False
         'オプション項目ファイルが読めない
-        Dim txt1 As String
-        Dim txt2 As String
+        Dim cline As String
+        Dim realline As String
         Dim cmt As String
         Dim datas() As String
 
@@ -497,17 +497,17 @@ Public Class cCom
         cmt = ""
         Try
             While sr.Peek() <> -1
-                txt1 = sr.ReadLine()
-                buffer = fileCode.GetBytes(txt1)
+                cline = sr.ReadLine()
+                buffer = fileCode.GetBytes(cline)
                 ' The line was already decoded as Shift_JIS, so going through code page 932 again
                 ' gives back the same text for characters that code page holds.
-                txt2 = fileCodeUnicode.GetString(System.Text.Encoding.Convert(fileCode, fileCodeUnicode, buffer))
-                If Not txt2 = "" Then
-                    If txt2.Substring(0, 1) = "-" Then
-                        cmt = cmt & txt2 & vbCrLf
+                realline = fileCodeUnicode.GetString(System.Text.Encoding.Convert(fileCode, fileCodeUnicode, buffer))
+                If Not realline = "" Then
+                    If realline.Substring(0, 1) = "-" Then
+                        cmt = cmt & realline & vbCrLf
                     Else
-                        If txt2.IndexOf(",") <> -1 Then
-                            datas = txt2.Split(New Char() {","c})
+                        If realline.IndexOf(",") <> -1 Then
+                            datas = realline.Split(New Char() {","c})
                             SetRow(Integer.Parse(datas(0)), datas(1), datas(2), datas(3), datas(4))
                             cmt = ""
                         End If

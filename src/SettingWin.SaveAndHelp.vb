@@ -218,20 +218,20 @@ Partial Public Class SettingWin
     End Sub
 
     'コンボ
-    Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox301.SelectedIndexChanged
+    Private Sub ComboBox301_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox301.SelectedIndexChanged
 
     End Sub
 
     ''' <summary>
     ''' Only the enabled state follows the checkbox. The level value itself is always saved.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox101.CheckedChanged
+    Private Sub CheckBox101_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox101.CheckedChanged
         Label20.Enabled = CheckBox101.Checked
         NumericUpDown105.Enabled = CheckBox101.Checked
     End Sub
 
     'オート離れ追従設定
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton201.CheckedChanged
+    Private Sub RadioButton201_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton201.CheckedChanged
         ' Disabling the group does not stop its values from being saved.
         GroupBox203.Enabled = RadioButton201.Checked
     End Sub

@@ -102,7 +102,7 @@ Public Class cEnemy
     End Sub
 
     Public Sub SetRow(ByVal a_id As Integer, ByVal a_name As String, _
-                      ByVal a_priority As String, ByVal a_actvie As String, _
+                      ByVal a_priority As String, ByVal a_active As String, _
                       ByVal a_cc As String, ByVal a_skill As String, _
                       ByVal a_slevel As String, ByVal a_vcast As String, _
                       ByVal a_same As String, ByVal a_1st As String, _
@@ -123,7 +123,7 @@ Public Class cEnemy
                 row("EnemyName") = "(不明)"
             End If
             row("Priority") = a_priority
-            row("Active") = a_actvie
+            row("Active") = a_active
             row("CC") = a_cc
             row("Skill") = a_skill
             row("SLevel") = a_slevel
@@ -141,7 +141,7 @@ Public Class cEnemy
             ' settings untouched.
             If a_name <> "" Then row("EnemyName") = a_name
             If a_priority <> "" Then row("Priority") = a_priority
-            If a_actvie <> "" Then row("Active") = a_actvie
+            If a_active <> "" Then row("Active") = a_active
             If a_cc <> "" Then row("CC") = a_cc
             If a_skill <> "" Then row("Skill") = a_skill
             If a_slevel <> "" Then row("SLevel") = a_slevel
@@ -162,8 +162,8 @@ Public Class cEnemy
         If a_priority <> "" Then
             If Integer.Parse(a_priority) < 0 Or Integer.Parse(a_priority) > 9 Then row("Priority") = 5
         End If
-        If a_actvie <> "" Then
-            If Not (Integer.Parse(a_actvie) = 1 Or Integer.Parse(a_actvie) = 0) Then row("Active") = 0
+        If a_active <> "" Then
+            If Not (Integer.Parse(a_active) = 1 Or Integer.Parse(a_active) = 0) Then row("Active") = 0
         End If
         If a_cc <> "" Then
             If Not (Integer.Parse(a_cc) = 1 Or Integer.Parse(a_cc) = 0) Then row("CC") = 0
@@ -339,7 +339,7 @@ Public Class cEnemy
         Dim retstr As String
         Dim wstr As String
         Dim wrow As DataRow
-        Dim skill As Integer
+        Dim packed As Integer
 
         retstr = ""
         For Each wrow In Me.Rows
@@ -367,21 +367,21 @@ Public Class cEnemy
                 ' SBlock, SSelect, First, Same and Priority the digits of the third. For
                 ' example SArea 1, STimes 0, vCast 3, SLevel 2 and Skill 1 give 10321. A field
                 ' above 9 would carry into the next digit.
-                skill = Integer.Parse(wrow("SArea").ToString()) * 10000
-                skill = skill + Integer.Parse(wrow("STimes").ToString()) * 1000
-                skill = skill + Integer.Parse(wrow("vCast").ToString()) * 100
-                skill = skill + Integer.Parse(wrow("SLevel").ToString()) * 10
-                skill = skill + Integer.Parse(wrow("Skill").ToString())
-                wstr = wstr & skill.ToString() & " , "
-                skill = Integer.Parse(wrow("CC").ToString()) * 2
-                skill = skill + Integer.Parse(wrow("Active").ToString())
-                wstr = wstr & skill.ToString() & " , "
-                skill = Integer.Parse(wrow("SBlock").ToString()) * 10000
-                skill = skill + Integer.Parse(wrow("SSelect").ToString()) * 1000
-                skill = skill + Integer.Parse(wrow("First").ToString()) * 100
-                skill = skill + Integer.Parse(wrow("Same").ToString()) * 10
-                skill = skill + Integer.Parse(wrow("Priority").ToString())
-                wstr = wstr & skill.ToString() & " , "
+                packed = Integer.Parse(wrow("SArea").ToString()) * 10000
+                packed = packed + Integer.Parse(wrow("STimes").ToString()) * 1000
+                packed = packed + Integer.Parse(wrow("vCast").ToString()) * 100
+                packed = packed + Integer.Parse(wrow("SLevel").ToString()) * 10
+                packed = packed + Integer.Parse(wrow("Skill").ToString())
+                wstr = wstr & packed.ToString() & " , "
+                packed = Integer.Parse(wrow("CC").ToString()) * 2
+                packed = packed + Integer.Parse(wrow("Active").ToString())
+                wstr = wstr & packed.ToString() & " , "
+                packed = Integer.Parse(wrow("SBlock").ToString()) * 10000
+                packed = packed + Integer.Parse(wrow("SSelect").ToString()) * 1000
+                packed = packed + Integer.Parse(wrow("First").ToString()) * 100
+                packed = packed + Integer.Parse(wrow("Same").ToString()) * 10
+                packed = packed + Integer.Parse(wrow("Priority").ToString())
+                wstr = wstr & packed.ToString() & " , "
                 wstr = wstr & wrow("SRate").ToString()
                 retstr = retstr & wstr & vbCrLf
 
@@ -568,12 +568,12 @@ Public Class cFriend
 
     Public Sub SetRow(ByVal a_id As Integer, ByVal a_name As String, ByVal a_lock As String, ByVal a_auto As String)
         Dim row As DataRow
-        Dim authval As Boolean
+        Dim autoval As Boolean
         Dim lockval As Boolean
 
         ' Only "1" counts as true; "" or anything else is false, matching the "1" or "" that
         ' SaveIni writes.
-        authval = (a_auto = "1")
+        autoval = (a_auto = "1")
         lockval = (a_lock = "1")
         row = Me.Rows.Find(a_id)
         If row Is Nothing Then
@@ -581,13 +581,13 @@ Public Class cFriend
             row("ID") = a_id
             row("NAME") = a_name
             row("LOCK") = lockval
-            row("AUTO") = authval
+            row("AUTO") = autoval
             Me.Rows.Add(row)
         Else
             If a_name <> "" Then row("NAME") = a_name
             ' Unlike NAME, both flags are always overwritten on an existing row.
             row("LOCK") = lockval
-            row("AUTO") = authval
+            row("AUTO") = autoval
         End If
     End Sub
     Public Sub DelRow(ByVal key As String)
@@ -642,32 +642,32 @@ Public Class cFriend
     End Function
     Public Function SaveIni(ByVal fname As String) As Boolean
         Dim retstr As String
-        Dim writehalf As String
+        Dim wstr As String
         Dim wrow As DataRow
-        Dim skill As String
+        Dim flag As String
 
         retstr = ""
         For Each wrow In Me.Rows
             If wrow("ID").ToString() <> "" Then
-                writehalf = wrow("ID").ToString() & ","
+                wstr = wrow("ID").ToString() & ","
                 ' Fields are joined without quoting, so a name containing a comma would shift
                 ' the later fields on reload.
-                writehalf = writehalf & wrow("NAME").ToString() & ","
+                wstr = wstr & wrow("NAME").ToString() & ","
                 If CType(wrow("LOCK"), Boolean) Then
-                    skill = "1"
+                    flag = "1"
                 Else
-                    skill = ""
+                    flag = ""
                 End If
                 ' Flags are written as "1" or "" with a trailing comma, the form LoadIni reads
                 ' back.
-                writehalf = writehalf & skill & ","
+                wstr = wstr & flag & ","
                 If CType(wrow("AUTO"), Boolean) Then
-                    skill = "1"
+                    flag = "1"
                 Else
-                    skill = ""
+                    flag = ""
                 End If
-                writehalf = writehalf & skill & ","
-                retstr = retstr & writehalf & vbCrLf
+                wstr = wstr & flag & ","
+                retstr = retstr & wstr & vbCrLf
 
             End If
         Next
