@@ -81,9 +81,9 @@ Public Class ComEdit
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim ret As Long = MsgBox("設定を保存します。編集前の状態に戻せなくなります。実行しますか？", MsgBoxStyle.OkCancel)
-        ' MsgBox returns 1 for OK, so anything else, including Cancel, aborts the save.
-        If ret <> 1 Then
+        Dim ret As MsgBoxResult = MsgBox("設定を保存します。編集前の状態に戻せなくなります。実行しますか？", MsgBoxStyle.OkCancel)
+        ' Anything but OK, including Cancel, aborts the save.
+        If ret <> MsgBoxResult.Ok Then
             Exit Sub
         End If
 
@@ -117,7 +117,6 @@ Public Class ComEdit
         Dim num As Integer = 0
         Dim it As String = e.Data.GetData(GetType(String)).ToString
 
-        Dim page As Integer = Me.ListBox2.SelectedIndex + 1
         ' This searches names across IDs 1 to 499. If two IDs share a name, the last one found
         ' wins. If nothing matches, num stays 0 and the label is left unchanged.
         For i As Integer = 1 To 499 Step 1
@@ -128,7 +127,7 @@ Public Class ComEdit
         Next
         If num <> 0 Then
             sender.Text = it
-            Me.comTable.SetRow(sender.Name.ToString(), num, "")
+            Me.comTable.SetRow(sender.Name, num, "")
         End If
 
 
@@ -181,7 +180,6 @@ Public Class ComEdit
 
 
                 If (ct.Length > 0) Then
-                    Dim cl As Control = ct(0)
                     strLua &= "CMD_TABLE[" & (it_y + 1).ToString() & "][" & j.ToString() & "] = { func = "
                     ' Method and Prm are inserted into the Lua source exactly as stored, without
                     ' quoting.
@@ -244,8 +242,8 @@ Public Class ComEdit
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim ret As Long = MsgBox("項目すべてを初期値に設定します。保存はしません。実行しますか？", MsgBoxStyle.OkCancel)
-        If ret <> 1 Then
+        Dim ret As MsgBoxResult = MsgBox("項目すべてを初期値に設定します。保存はしません。実行しますか？", MsgBoxStyle.OkCancel)
+        If ret <> MsgBoxResult.Ok Then
             Exit Sub
         End If
         Me.loadTable(sFpath & "master\cmdtable.txt")

@@ -47,7 +47,6 @@ Public Class TDataGridView
 
         Dim thisCol As Integer = CurrentCellAddress.X
         Dim thisRow As Integer = CurrentCellAddress.Y
-        Dim selectCells = SelectedCells
 
         If e.KeyCode = Keys.Delete Then
             Item(thisCol, thisRow).Value = ""
@@ -101,7 +100,7 @@ Public Class TDataGridView
         For Each cell As DataGridViewCell In SelectedCells
             If cell.ReadOnly = False Then
                 ' The EnemyName column keeps its value when a row is pasted.
-                If cell.OwningColumn.Name.ToString <> "EnemyName" Then
+                If cell.OwningColumn.Name <> "EnemyName" Then
                     cell.Value = csv(cell.ColumnIndex)
                 End If
 

@@ -579,8 +579,7 @@ Public Class EnemyEdit
                 MsgBox("中止します。")
                 Exit Sub
             End If
-            ' seldata is converted through its string form, so it must hold a whole number.
-            eidx = CInt(sFm.seldata.ToString)
+            eidx = sFm.seldata
             If eidx = 0 Then
                 '選択されない
                 MsgBox("中止します。")

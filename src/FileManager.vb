@@ -36,7 +36,6 @@ Public Class FileManager
     ' file manager functions
     Public Shared Function backupFiles(ByVal tgt As Integer, ByVal type As Integer) As Integer
         Dim dir_dst, dir_src, bak_path As String
-        Dim ret As Integer = 0
 
         ' fpath must end with a separator. The slot folder is "backup0" plus tgt, so tgt 3 gives
         ' backup03. The folder must already exist for File.Copy.
@@ -57,7 +56,7 @@ Public Class FileManager
                 System.IO.File.Copy(dir_dst, bak_path & "\" & f, True)
             End If
         Next
-        Return ret
+        Return 0
     End Function
     ''' <summary>
     ''' Overwrites the live settings files with every listed file found in the slot.

@@ -147,7 +147,7 @@ Public Class FriendWin
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        Dim ret As Long
+        Dim ret As MsgBoxResult
         Dim cl As DataGridViewCell
         Dim tgt As String = ""
 

@@ -526,7 +526,6 @@ Public Class MainWin
         UpdateMessage()
 
         If dtNextfeed.Subtract(DateTime.Now).TotalHours < 2 Then
-            showtime.Text = dtNextfeed.Subtract(DateTime.Now).Seconds.ToString
             showtime.Text = String.Format("あと {0,2:00} 分 {1,2:00} 秒", dtNextfeed.Subtract(DateTime.Now).Minutes, dtNextfeed.Subtract(DateTime.Now).Seconds)
             ' The time is pushed 10 years ahead so the popup fires once. closeFeedwin rearms it.
             If dtNextfeed.Subtract(DateTime.Now).TotalSeconds <= 0 Then
@@ -857,7 +856,7 @@ Public Class MainWin
 
         ' Remove(0, 5) strips "Label", so Label7 sends "7" and Label103 sends "103". The designer
         ' names must keep that prefix.
-        oDataname = sender.Name.ToString.Remove(0, 5)
+        oDataname = sender.Name.Remove(0, 5)
         s = "AlviVel : ！入力 " & oDataname
         If s <> "" Then
             chat.ChatCommand(s)

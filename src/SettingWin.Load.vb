@@ -270,10 +270,10 @@ Partial Public Class SettingWin
         NumericUpDown104.Value = Decimal.Parse(opt.GetString("ACTIVERANGE_OPC_INSIGHT"))
         NumericUpDown105.Value = Decimal.Parse(opt.GetString("IN_PARTY_ATTACK_LEVEL"))
         ' A value of 0–3 checks exactly one of the four buttons. Any other value checks none.
-        RadioButton141.Checked = Boolean.Parse(opt.GetInt("CHANGE_ENEMY_ONATTACK") = 0)
-        RadioButton142.Checked = Boolean.Parse(opt.GetInt("CHANGE_ENEMY_ONATTACK") = 1)
-        RadioButton143.Checked = Boolean.Parse(opt.GetInt("CHANGE_ENEMY_ONATTACK") = 2)
-        RadioButton144.Checked = Boolean.Parse(opt.GetInt("CHANGE_ENEMY_ONATTACK") = 3)
+        RadioButton141.Checked = opt.GetInt("CHANGE_ENEMY_ONATTACK") = 0
+        RadioButton142.Checked = opt.GetInt("CHANGE_ENEMY_ONATTACK") = 1
+        RadioButton143.Checked = opt.GetInt("CHANGE_ENEMY_ONATTACK") = 2
+        RadioButton144.Checked = opt.GetInt("CHANGE_ENEMY_ONATTACK") = 3
 
         NumericUpDown201.Value = Decimal.Parse(opt.GetString("DISTANCE_OWNER_NORMAL"))
         NumericUpDown202.Value = Decimal.Parse(opt.GetString("DISTANCE_OWNER_REST"))

@@ -7,7 +7,7 @@ Partial Public Class SettingWin
     ''' branch clears the help.
     ''' </summary>
     Private sub TabPage9_items(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox903.MouseHover, Label903.MouseHover, NumericUpDown903.MouseClick, GroupBox902.MouseHover, Label902.MouseHover, NumericUpDown902.MouseClick, CheckBox903.MouseHover, Label921.MouseHover, Label922.MouseHover, GroupBox901.MouseHover, Label901.MouseHover, NumericUpDown901.MouseClick
-        Dim name As String = sender.Name.ToString()
+        Dim name As String = sender.Name
         If name = GroupBox901.Name Then
             RichTextBox999.Text = "ホムが自動スキルを使用する確率の計算条件です。AIサイクルごとにこの確率で使用を試みることに注意してください。"
         ElseIf name = GroupBox902.Name Then
@@ -219,8 +219,6 @@ Partial Public Class SettingWin
     ''' dropped. A file with fewer lines than the highest tag throws. Always returns True.
     ''' </summary>
     Private Function loadBList() As Boolean
-        Dim rc As Boolean = True
-
         If Not IO.File.Exists(TextBox6.Text & "\backup.ini") Then
             IO.File.Copy(TextBox6.Text & "\master\backup.ini", TextBox6.Text & "\backup.ini")
         End If
@@ -230,7 +228,7 @@ Partial Public Class SettingWin
 
         Dim lines() As String = Split(datasets, vbCrLf)
         For Each ctl As Control In GBC01.Controls
-            If ctl.AccessibilityObject.Role.ToString = "RadioButton" Then
+            If TypeOf ctl Is RadioButton Then
                 Dim slot As Integer = Int32.Parse(ctl.Tag) - 1
                 Dim fields() As String = Split(lines(slot), ",")
                 backup_type(slot) = Int32.Parse(fields(0))
@@ -238,7 +236,7 @@ Partial Public Class SettingWin
                 ctl.Text = backup_txt(slot)
             End If
         Next
-        Return rc
+        Return True
     End Function
 
     ''' <summary>
@@ -276,7 +274,7 @@ Partial Public Class SettingWin
             cat += 31
         End If
         For Each ctl As Control In GBC01.Controls
-            If ctl.AccessibilityObject.Role.ToString = "RadioButton" AndAlso DirectCast(ctl, RadioButton).Checked Then
+            If TypeOf ctl Is RadioButton AndAlso DirectCast(ctl, RadioButton).Checked Then
                 idx = Int32.Parse(ctl.Tag) - 1
                 ' A non-zero result stops everything before the slot text, arrays or file are
                 ' touched.
@@ -322,8 +320,8 @@ Partial Public Class SettingWin
     ''' </summary>
     Private Sub restore_core()
         For Each ctl As Control In GBC01.Controls
-            If ctl.AccessibilityObject.Role.ToString = "RadioButton" AndAlso DirectCast(ctl, RadioButton).Checked Then
-                FileManager.restoreFiles(Int32.Parse(DirectCast(ctl, RadioButton).Tag) - 1)
+            If TypeOf ctl Is RadioButton AndAlso DirectCast(ctl, RadioButton).Checked Then
+                FileManager.restoreFiles(Int32.Parse(ctl.Tag) - 1)
                 ctl.Text = TBC01.Text
                 Exit For
             End If
@@ -343,7 +341,7 @@ Partial Public Class SettingWin
         ' then disables restore and delete when the slot is selected again.
         TBC01.Text = "<<未登録>>"
         For Each ctl As Control In GBC01.Controls
-            If ctl.AccessibilityObject.Role.ToString = "RadioButton" AndAlso DirectCast(ctl, RadioButton).Checked Then
+            If TypeOf ctl Is RadioButton AndAlso DirectCast(ctl, RadioButton).Checked Then
                 idx = Int32.Parse(ctl.Tag) - 1
                 FileManager.deleteBackup(idx)
                 ctl.Text = TBC01.Text
@@ -478,7 +476,6 @@ Public Class cCom
     ''' fields with an integer first, e.g. "3,a,b,c,d", or it throws. Extra fields are ignored.
     ''' </summary>
     Public Function LoadOpt(ByVal fname As String) As Boolean
-        Dim rc As Boolean = False
         'オプション項目ファイルが読めない
         Dim cline As String
         Dim realline As String
@@ -517,8 +514,7 @@ Public Class cCom
         Finally
             sr.Close()
         End Try
-        rc = True
-        Return rc
+        Return True
     End Function
 
     ''' <summary>

@@ -247,7 +247,7 @@ Public Class cEnemy
                                       ((Int(Integer.Parse(sparam(2)) / 100)) Mod 10).ToString(), _
                                       ((Int(Integer.Parse(sparam(2)) / 1000)) Mod 10).ToString(), _
                                       ((Int(Integer.Parse(sparam(2)) / 10000)) Mod 10).ToString(), _
-                                      Int(Integer.Parse(sparam(3))).ToString(), _
+                                      Integer.Parse(sparam(3)).ToString(), _
                                    ((Int(Integer.Parse(sparam(0)) / 1000)) Mod 10).ToString(), ((Int(Integer.Parse(sparam(0)) / 10000)) Mod 10).ToString())
                             wcomment = ""
                         End If
@@ -440,10 +440,10 @@ Public Class cEnemy
 
         wrow = Me.Rows.Find(id)
         If wrow IsNot Nothing Then
-            If wrow("EnemyName").ToString() = "(不明)" Then Return id.ToString()
+            If wrow("EnemyName").ToString() = "(不明)" Then Return id
             Return wrow("EnemyName").ToString()
         Else
-            Return id.ToString()
+            Return id
         End If
     End Function
 End Class
