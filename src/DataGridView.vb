@@ -22,7 +22,6 @@ Public Class cItem
         End If
 
 
-        'Terminar
         dtLimit = DateTime.Now.AddSeconds(d)
 
     End Sub

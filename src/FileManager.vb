@@ -7,7 +7,7 @@ Public Class FileManager
     Private Shared fpath As String
     ' backup files
     Private Shared backup_files(50) As String
-    ' Constractors
+    ' Constructor
     Public Sub New()
 
         ' Copy data files list

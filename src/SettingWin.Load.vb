@@ -69,7 +69,7 @@ Partial Public Class SettingWin
             ListBoxA91.Items.Add(sk_atk(1, i))
         Next
 
-        ' スキル：BOOST_SKILL_TYPE1/BOOST_SKILL_TYPE2
+        ' スキル：BREAK_SKILL_TYPE
         sk_brk(0, 0) = "0" : sk_brk(1, 0) = "（なし）"
         sk_brk(0, 1) = "8013" : sk_brk(1, 1) = "カプリス"
         sk_brk(0, 2) = "8024" : sk_brk(1, 2) = "イレイサーカッター"

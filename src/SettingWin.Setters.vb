@@ -28,7 +28,7 @@ Partial Public Class SettingWin
         TextBox6.Text = MeOpt.GetString("AI_PATH")
         TextBox7.Text = MeOpt.GetString("MSG_PATH")
 
-    End Sub 'SetOpt - Menyetel obyek Options
+    End Sub
 
     ''' <summary>
     ''' Keeps the reference only. No control is updated here.
@@ -36,11 +36,10 @@ Partial Public Class SettingWin
     Public Sub SetChat(ByRef obj As chatdata)
         chat = obj
 
-    End Sub 'SetChat - Menyetel obyek chat
+    End Sub
 
     ''' <summary>
-    ''' Replaces the whole text, so only the last message stays visible. Like any control access, it
-    ''' must run on the thread that created the form.
+    ''' Replaces the whole text, so only the last message stays visible.
     ''' </summary>
     Private Sub dprint(data As String)
         TextBox1.Text = data

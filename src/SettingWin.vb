@@ -52,28 +52,11 @@ Partial Public Class SettingWin
     Friend WithEvents LblC04 As System.Windows.Forms.Label
     Friend WithEvents NUMC01 As System.Windows.Forms.NumericUpDown
 
-    ''' <summary>
-    ''' A class-level Dim is Private, so only this class reads opt. MeOpt below has the same type
-    ''' and is the member open to outside code.
-    ''' </summary>
     Dim opt As cOpt
-    ''' <summary>
-    ''' MeOpt is a public field, not a property. Any holder of the form can replace it directly, and
-    ''' the form gets no notice of the change.
-    ''' </summary>
     Public MeOpt As cOpt
     Dim chat As chatdata
-    ''' <summary>
-    ''' A Boolean field starts as False until it is set.
-    ''' </summary>
     Dim DebugMode As Boolean
-    ''' <summary>
-    ''' This starts as False and keeps that value until some code in this class sets it.
-    ''' </summary>
     Dim nonNumberEntered As Boolean
-    ''' <summary>
-    ''' This starts at 0 until assigned, the same as currentSPR below.
-    ''' </summary>
     Dim currenthom As Integer
     Dim currentSPR As Integer
     ''' <summary>
@@ -82,10 +65,6 @@ Partial Public Class SettingWin
     ''' VB bounds are inclusive, so sk_atk(1, 15) holds 16 entries.
     ''' </summary>
     Dim sk_atk(1, 15) As String
-    ''' <summary>
-    ''' This is a one-dimensional array, so it takes a single index, unlike the String(,) tables
-    ''' around it.
-    ''' </summary>
     Dim sk_atk_txt() As String
     Dim sk_bst(1, 13) As String
     Dim sk_rst(1, 3) As String
