@@ -175,7 +175,7 @@ Partial Public Class SettingWin
     End Sub
 #End Region
 
-#Region "TabPage11"
+#Region "TabPage1"
     ''' <summary>
     ''' Unchecking the other box runs its handler, which writes its own help. This handler writes
     ''' afterwards, so the clicked box's help is what stays. Both boxes may be unchecked at once.
@@ -210,7 +210,7 @@ Partial Public Class SettingWin
     End Sub
 #End Region
 
-#Region "TabPage11 GroupBoxC01"
+#Region "TabPage7 GroupBoxC01"
 
 #Region "Backup/Restore"
     ''' <summary>
@@ -399,7 +399,7 @@ Partial Public Class SettingWin
 #End Region
 End Class
 
-#Region "Skill_Replace related"
+#Region "Command list"
 Public Class cCom
     Inherits System.Data.DataTable
 
